@@ -1,0 +1,200 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmInsFormTextArea
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInsFormTextArea))
+        Me.cmdCancel = New System.Windows.Forms.Button
+        Me.cmdOK = New System.Windows.Forms.Button
+        Me.txtCols = New System.Windows.Forms.NumericUpDown
+        Me.txtRows = New System.Windows.Forms.NumericUpDown
+        Me.txtInitValue = New System.Windows.Forms.TextBox
+        Me.txtName = New System.Windows.Forms.TextBox
+        Me.chkReadOnly = New System.Windows.Forms.CheckBox
+        Me.txtTabIndex = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        CType(Me.txtCols, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRows, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'cmdCancel
+        '
+        Me.cmdCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdCancel.Location = New System.Drawing.Point(312, 40)
+        Me.cmdCancel.Name = "cmdCancel"
+        Me.cmdCancel.Size = New System.Drawing.Size(75, 23)
+        Me.cmdCancel.TabIndex = 13
+        Me.cmdCancel.Text = "Cancel"
+        Me.cmdCancel.UseVisualStyleBackColor = True
+        '
+        'cmdOK
+        '
+        Me.cmdOK.Location = New System.Drawing.Point(312, 8)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Size = New System.Drawing.Size(75, 23)
+        Me.cmdOK.TabIndex = 12
+        Me.cmdOK.Text = "&OK"
+        Me.cmdOK.UseVisualStyleBackColor = True
+        '
+        'txtCols
+        '
+        Me.txtCols.Location = New System.Drawing.Point(96, 104)
+        Me.txtCols.Maximum = New Decimal(New Integer() {2000, 0, 0, 0})
+        Me.txtCols.Name = "txtCols"
+        Me.txtCols.Size = New System.Drawing.Size(56, 20)
+        Me.txtCols.TabIndex = 8
+        Me.txtCols.Value = New Decimal(New Integer() {10, 0, 0, 0})
+        '
+        'txtRows
+        '
+        Me.txtRows.Location = New System.Drawing.Point(96, 72)
+        Me.txtRows.Maximum = New Decimal(New Integer() {2000, 0, 0, 0})
+        Me.txtRows.Name = "txtRows"
+        Me.txtRows.Size = New System.Drawing.Size(56, 20)
+        Me.txtRows.TabIndex = 6
+        Me.txtRows.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        '
+        'txtInitValue
+        '
+        Me.txtInitValue.Location = New System.Drawing.Point(96, 40)
+        Me.txtInitValue.Name = "txtInitValue"
+        Me.txtInitValue.Size = New System.Drawing.Size(192, 20)
+        Me.txtInitValue.TabIndex = 4
+        '
+        'txtName
+        '
+        Me.txtName.Location = New System.Drawing.Point(96, 8)
+        Me.txtName.Name = "txtName"
+        Me.txtName.Size = New System.Drawing.Size(192, 20)
+        Me.txtName.TabIndex = 2
+        '
+        'chkReadOnly
+        '
+        Me.chkReadOnly.AutoSize = True
+        Me.chkReadOnly.Location = New System.Drawing.Point(16, 168)
+        Me.chkReadOnly.Name = "chkReadOnly"
+        Me.chkReadOnly.Size = New System.Drawing.Size(80, 17)
+        Me.chkReadOnly.TabIndex = 11
+        Me.chkReadOnly.Text = "Is read-only"
+        Me.chkReadOnly.UseVisualStyleBackColor = True
+        '
+        'txtTabIndex
+        '
+        Me.txtTabIndex.Location = New System.Drawing.Point(96, 136)
+        Me.txtTabIndex.Name = "txtTabIndex"
+        Me.txtTabIndex.Size = New System.Drawing.Size(56, 20)
+        Me.txtTabIndex.TabIndex = 10
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(8, 136)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(57, 13)
+        Me.Label5.TabIndex = 9
+        Me.Label5.Text = "Tab-index:"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(8, 104)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(50, 13)
+        Me.Label4.TabIndex = 7
+        Me.Label4.Text = "Columns:"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(8, 72)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(37, 13)
+        Me.Label3.TabIndex = 5
+        Me.Label3.Text = "Rows:"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(8, 40)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(63, 13)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "Initial value:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(8, 8)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(38, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Name:"
+        '
+        'frmInsFormTextArea
+        '
+        Me.AcceptButton = Me.cmdOK
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.cmdCancel
+        Me.ClientSize = New System.Drawing.Size(398, 196)
+        Me.Controls.Add(Me.txtCols)
+        Me.Controls.Add(Me.txtRows)
+        Me.Controls.Add(Me.txtInitValue)
+        Me.Controls.Add(Me.txtName)
+        Me.Controls.Add(Me.chkReadOnly)
+        Me.Controls.Add(Me.txtTabIndex)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.cmdCancel)
+        Me.Controls.Add(Me.cmdOK)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmInsFormTextArea"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Insert Form Text Area"
+        CType(Me.txtCols, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRows, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents txtCols As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRows As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtInitValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents chkReadOnly As System.Windows.Forms.CheckBox
+    Friend WithEvents txtTabIndex As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

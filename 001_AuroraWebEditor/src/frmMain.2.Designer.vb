@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblQuickStartBar As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents btnCloseQuickStart As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuInsertBackgroundSound As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertCodeComment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashSecondaryInsertFunctions As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDashInsertDateTime As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDashFormElements As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuInsFormComboBox As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormButton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormListBox As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormField As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormCheckBox As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormHiddenField As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormRadioButton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormTextArea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsFormTextBox As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cdlTemplateSave As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents tbrInsertItems As System.Windows.Forms.ToolStrip
+    Friend WithEvents pnlQuickStart As System.Windows.Forms.Panel
+    Friend WithEvents btnInsertImage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertHyperlink As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertTable As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuViewInsertToolbar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSepInsFormObjects As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnInsertFormField As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormCheckBox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormComboBox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormHiddenField As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormListBox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormRadioButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormTextArea As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnInsertFormTextBox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblQuickStartCreateNewFromTemplate As System.Windows.Forms.Label
+    Friend WithEvents mnuTable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertTable2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashInsertTable2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTableInsertRow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTableInsertColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashTableMergeCells As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTableMergeCells As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTableInsertCell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashTableInsertCell As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTableDeleteRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTableDeleteColumns As System.Windows.Forms.ToolStripMenuItem
+End Class

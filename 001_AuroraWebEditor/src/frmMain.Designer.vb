@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuInsertHyperlink As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertImage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertTable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFormat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFormatFont As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashFont As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuBold As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuItalic As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUnderline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSpelling As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileHorizontally As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileVertically As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCascade As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuArrangeIcons As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpContents As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTutorials As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashHelpContentsandIndex As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuWebMMASite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTechSupport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDashOnlineAssistance As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sbrMain As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tabDocuments As System.Windows.Forms.TabControl
+    Friend WithEvents pnlQuickStartContents As System.Windows.Forms.Panel
+    Friend WithEvents lblQuickStartTitleWebpageCreation As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartWWWNewsletter As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartWWWArticles As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartWWWCodeguide As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartFTPSoftware As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartHosting As System.Windows.Forms.Label
+    Friend WithEvents lblUsefulWebsites As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartMMASite As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartHelp As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartTitleKoalaEdit As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartOpenWebpage As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartCreateNewWebpage As System.Windows.Forms.Label
+    Friend WithEvents lblQuickStartTutorials As System.Windows.Forms.Label
+    Friend WithEvents cdlOpen As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents tmrClipboardCheck As System.Windows.Forms.Timer
+    Friend WithEvents mnnuDashUpdates As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents imlDocumentBar As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCheckForUpdates As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tbrQuickStartBar As System.Windows.Forms.ToolStrip
+End Class
