@@ -6,7 +6,6 @@ Partial Public Class frmMain
     ''' Declared WithEvents so that handlers in this class can attach to the print document's events
     ''' with Handles clauses.
     ''' </summary>
-    Private WithEvents pdoc As PrintDocument    'Declares the print document object
     ''' <summary>
     ''' Shows the template chooser modally and branches on what it reports. ShowDialog blocks until
     ''' frmNew closes, so RequestedTemplate is read only after the user has finished choosing. Under
