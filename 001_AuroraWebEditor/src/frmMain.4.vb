@@ -15,6 +15,14 @@ Partial Public Class frmMain
     ''' failing step, such as there being no active child, is skipped silently.
     ''' </summary>
     Private StateValue As Integer
+
+    'The page-title box's flags, held as "True"/"False" text and read through CBool
+    Private DocumentTitleLocked As String = CStr(False)
+    Private DocumentTitleIsEditing As String = CStr(False)
+
+    'The HTML Help API that opens the program's help file on a topic
+    Private Declare Function HtmlHelp Lib "hhctrl.ocx" Alias "HtmlHelpA" (ByVal hwndCaller As Integer, ByVal pszFile As String, ByVal uCommand As Integer, ByVal dwData As Integer) As Integer
+    Private Const HH_DISPLAY_TOPIC As Integer = &H0
 #Region "Windows Form Designer generated code "
 #End Region
 
@@ -974,6 +982,15 @@ Partial Public Class frmMain
             End If
         End With
 
+    End Sub
+
+    'Applies the font chosen in the formatting toolbar to the selection
+    Public Sub SetDocumentFont(ByVal FontName As String)
+        DocumentFormatText("<font face=""" & FontName & """>", "</font>")
+    End Sub
+
+    Public Sub SetDocumentFontSize(ByVal FontSize As Long)
+        DocumentFormatText("<font" & ReturnFontSize(FontSize) & ">", "</font>")
     End Sub
 
     Public Sub DocumentFormatText(ByVal BeginElement As String, ByVal EndElement As String)

@@ -89,6 +89,10 @@ Partial Public Class frmMain
         
         EnableDisableObjects(False)
 
+        'Font boxes of the formatting toolbar: the installed font families and the sizes that ReturnFontSize knows
+        For Each InstalledFont As FontFamily In FontFamily.Families : cboFont.Items.Add(InstalledFont.Name) : Next
+        cboFontSize.Items.AddRange(New Object() {"7", "10", "12", "14", "18", "24", "36"})
+
         ' Widths are read before the bars are shown so each opens at its saved size. The defaults
         ' are 180 and 230 pixels.
         pnlQuickStart.Width = VB.GetSetting("Aurora Web Editor", "Settings", "QuickStartWidth", "180")
@@ -142,10 +146,8 @@ Partial Public Class frmMain
         Dim strCommandLine As String = VB.Command()
         
         If Not strCommandLine = "" Then
-            ' A one-character argument gives a length of -1. Mid then raises an error that On
-            ' Error Resume Next skips, so nothing opens. Only one path is opened; any further
-            ' arguments stay part of that path.
-            OpenDocument(Mid(strCommandLine, 2, Len(strCommandLine) - 2)) 'When passed from windows the full file path is usually wrapped in quotes. Remove the first and last characters.
+            ' Only one path is opened; any further arguments stay part of that path.
+            OpenDocument(strCommandLine.Trim(""""c)) 'When passed from windows the full file path is usually wrapped in quotes. Remove them when they are there.
         Else
             ' Only 0 shows the Welcome dialog and only 1 opens a blank document. Any other stored
             ' value starts with no document. A file given on the command line always wins over
