@@ -120,7 +120,7 @@ Public Class frmInsHyperlink
         ElseIf optLinkTypeImage.Checked = True Then
             ' The image branch adds a border attribute to the anchor, then an img element with the
             ' image path as its source.
-            LinkCode = LinkCode & "border=" & Chr(34) & "0" & Chr(34) & "><img src=" & Chr(34) & txtImagePath.Text & Chr(34)
+            LinkCode = LinkCode & " border=" & Chr(34) & "0" & Chr(34) & "><img src=" & Chr(34) & txtImagePath.Text & Chr(34)
             If txtImageAltText.Text <> "" Then
                 LinkCode = LinkCode & " alt=" & Chr(34) & txtImageAltText.Text & Chr(34)
             End If

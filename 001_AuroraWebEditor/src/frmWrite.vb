@@ -532,7 +532,7 @@ ExitSub:
             If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) = True Then
                 ' Over 82000 characters, with colouring on and the tips setting read here not
                 ' "true", a dialog offers to turn colouring off before the insert.
-                If LCase(GetSetting("Koala Edit", "Settings", "HideKoalaTips", "false")) = "false" And UseColourCoding = True And Len(Clipboard.GetDataObject.GetData(DataFormats.Text).ToString) > 82000 Then
+                If LCase(GetSetting("Aurora Web Editor", "Settings", "HideTips", "false")) = "false" And UseColourCoding = True And Len(Clipboard.GetDataObject.GetData(DataFormats.Text).ToString) > 82000 Then
                     Dim TipMessage As New frmDesignTip
                     TipMessage.ShowDialog(Me)
                     If TipMessage.DisableColourCoding = True Then DisableColourCoding()

@@ -13,7 +13,8 @@ Module modExcludePath
         Dim Present As String
         Dim StartForm As frmWrite
         Present = ""
-        StartForm = ActiveChild
+        'The dialogs hand in their owner: the main window, whose active child is the document
+        StartForm = If(ActiveChild.IsMdiContainer, ActiveChild.ActiveMdiChild, ActiveChild)
 
         If LCase$(GetSetting("BA2007", "Settings", "ExcludeBasePath", "true")) = "true" Then
             If StartForm.FilePathLocation <> "" Then
