@@ -989,6 +989,15 @@ Partial Public Class frmMain
         DocumentFormatText("<font face=""" & FontName & """>", "</font>")
     End Sub
 
+    'Puts the visual editor's current font name and size into the formatting toolbar's boxes
+    Public Sub CheckCurrentDHTMLFonts()
+        On Error Resume Next
+        With CType(ActiveMdiChild, frmWrite)
+            cboFont.Text = .DHTMLEdit.ExecCommand(DHTMLEDLib.DHTMLEDITCMDID.DECMD_GETFONTNAME)
+            cboFontSize.Text = .DHTMLEdit.ExecCommand(DHTMLEDLib.DHTMLEDITCMDID.DECMD_GETFONTSIZE)
+        End With
+    End Sub
+
     Public Sub SetDocumentFontSize(ByVal FontSize As Long)
         DocumentFormatText("<font" & ReturnFontSize(FontSize) & ">", "</font>")
     End Sub
