@@ -1,0 +1,38 @@
+''' <summary>
+''' A window for inserting a radio button into a form. Radio buttons given the same group name
+''' form one group, of which only one can be selected.
+''' </summary>
+Public Class frmInsFormRadioButton
+    Public ParentDocumentFileName As String
+
+    ''' <summary>
+    ''' Stores the code for the radio button.
+    ''' </summary>
+    Public CodeOutput As String
+
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        On Error Resume Next
+        Dim strOutput As String
+
+        ' For example, group "size", value "L" and selected give
+        ' <input type="radio" name="size" value="L" checked>.
+        strOutput = "<input type=""radio"""
+
+        If txtName.Text <> "" Then strOutput = strOutput & " name=""" & txtName.Text & """"
+        If txtValue.Text <> "" Then strOutput = strOutput & " value=""" & txtValue.Text & """"
+        If chkChecked.Checked = True Then strOutput = strOutput & " checked"
+        If txtTabIndex.Text <> "" Then strOutput = strOutput & " tabindex=" & txtTabIndex.Text
+
+        strOutput = strOutput & ">"
+
+        ' Only OK sets CodeOutput, so a cancelled dialog leaves it empty.
+        CodeOutput = strOutput
+
+        Me.Close()
+    End Sub
+
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        On Error Resume Next
+        Me.Close()
+    End Sub
+End Class
