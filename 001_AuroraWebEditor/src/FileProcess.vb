@@ -19,8 +19,8 @@ Module FileProcess
         End If
     End Function
     ''' <summary>
-    ''' Returns the folder with its trailing backslash, so C:\a\b.txt gives C:\a\. A bare file name
-    ''' gives an empty string.
+    ''' Returns the folder with its trailing separator, so C:\a\b.txt gives C:\a\ (and /a/b.txt gives
+    ''' /a/ under Mono). A bare file name gives an empty string.
     ''' </summary>
     Function ReturnPathFromFile(ByVal RequestedFileName As String) As String
         On Error Resume Next
@@ -43,7 +43,7 @@ Module FileProcess
 
                 'Get the location of the last backslash
                 For SCount = Len(Filename) To 1 Step -1
-                    If Mid(Filename, SCount, 1) = "\" Then
+                    If Mid(Filename, SCount, 1) = "\" Or Mid(Filename, SCount, 1) = System.IO.Path.DirectorySeparatorChar Then
                         BLoci = SCount
                         GoTo FinishedSearch
                     End If
@@ -69,14 +69,15 @@ FinishedSearch:
     End Function
 
     ''' <summary>
-    ''' Returns the text after the last backslash, or the whole string when there is none. A path
-    ''' ending in a backslash gives an empty string.
+    ''' Returns the text after the last backslash (or system separator), or the whole string when
+    ''' there is none. A path ending in a separator gives an empty string.
     ''' </summary>
     Public Function StripFileNamePath(ByVal t As String) As String
         On Error Resume Next
         'Strips the file name and path
         Dim iPos As Integer
         Dim iStrt As Integer
+        t = Replace(t, System.IO.Path.DirectorySeparatorChar, "\") 'the system's separator (/ under Mono) counts as \ too
         iStrt = InStr(t, "\")
         iPos = 0
         Do While iStrt
