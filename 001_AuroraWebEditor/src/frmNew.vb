@@ -63,7 +63,7 @@ Public Class frmNew
     Private Sub lstNew_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstNew.SelectedIndexChanged
         On Error Resume Next
         ' For example, Site.ctp looks for Templates\Site_preview.jpg.
-        Dim tmpImage As String = Replace(ApplicationPath & "Templates\" & lstNew.SelectedItems(0).Text, ".ctp", "_preview.jpg")
+        Dim tmpImage As String = Replace(ApplicationPath & "Templates" & System.IO.Path.DirectorySeparatorChar & lstNew.SelectedItems(0).Text, ".ctp", "_preview.jpg") 'the picture loader takes no \ under Mono
         ' For Blank Document, or when there is no preview file, picClear's picture is shown
         ' instead.
         If lstNew.SelectedItems(0).Text = "Blank Document" Or Not CheckIfFileExists(tmpImage) Then
