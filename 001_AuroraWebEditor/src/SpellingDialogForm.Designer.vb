@@ -44,7 +44,6 @@ Partial Class SpellingDialogForm
         Me.AxWSpell1.Enabled = True
         Me.AxWSpell1.Location = New System.Drawing.Point(328, 120)
         Me.AxWSpell1.Name = "AxWSpell1"
-        Me.AxWSpell1.OcxState = CType(resources.GetObject("AxWSpell1.OcxState"), System.Windows.Forms.AxHost.State)
         Me.AxWSpell1.Size = New System.Drawing.Size(17, 22)
         Me.AxWSpell1.TabIndex = 0
         '

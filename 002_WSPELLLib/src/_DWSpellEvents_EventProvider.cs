@@ -631,7 +631,7 @@ namespace WSPELLLib
 		/// </summary>
 		public void Dispose()
 		{
-			Finalize();
+			UnadviseAll();
 			GC.SuppressFinalize(this);
 		}
 	}

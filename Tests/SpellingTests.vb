@@ -1,0 +1,29 @@
+Public Class SpellingTests
+
+    <Fact>
+    Public Sub StartStopsAtMisspelledWordAndChangeCorrectsIt()
+        Dim box As New RichTextBox With {.Text = "Ths is a tset of the the editor"}
+        Using dialog As New SpellingDialogForm
+            dialog.GetLanguage()
+            Assert.True(dialog.Start(box))
+            Assert.Equal("Ths", dialog.problemText.Text)
+            Assert.Contains("This", dialog.suggestionsList.Items.Cast(Of String)())
+
+            dialog.Show()
+            dialog.changeToText.Text = "This"
+            dialog.changeBtn.PerformClick()
+            Assert.Equal("This is a tset of the the editor", box.Text)
+            Assert.Equal("tset", dialog.problemText.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartOnTextWithoutErrorsReachesTheEnd()
+        Dim box As New RichTextBox With {.Text = "This is a test of the editor"}
+        Using dialog As New SpellingDialogForm
+            dialog.GetLanguage()
+            Assert.False(dialog.Start(box))
+        End Using
+    End Sub
+
+End Class
