@@ -50,7 +50,7 @@ Public Class SpellingDialogForm
 
         AxWSpell1.Suggest()
         suggestionsList.Items.Clear()
-        For Ctr = 0 To AxWSpell1.SuggestionCount
+        For Ctr = 0 To AxWSpell1.SuggestionCount - 1
             suggestionsList.Items.Add(AxWSpell1.Suggestion(CShort(Ctr)))
         Next
 
