@@ -122,11 +122,16 @@ namespace AxDHTMLEDLib
             return available ? DHTMLEDITCMDF.DECMDF_ENABLED : DHTMLEDITCMDF.DECMDF_DISABLED;
         }
 
-        /// <summary>Runs the undo, redo, select-all and clipboard commands; any other command changes nothing.</summary>
-        public void ExecCommand(DHTMLEDITCMDID cmdID)
+        /// <summary>Runs the undo, redo, select-all and clipboard commands and answers the font
+        /// queries; any other command changes nothing.</summary>
+        public object ExecCommand(DHTMLEDITCMDID cmdID)
         {
             switch (cmdID)
             {
+                case DHTMLEDITCMDID.DECMD_GETFONTNAME:
+                    return FontAttributeAtInsertionPoint("face");
+                case DHTMLEDITCMDID.DECMD_GETFONTSIZE:
+                    return FontAttributeAtInsertionPoint("size");
                 case DHTMLEDITCMDID.DECMD_UNDO:
                     if (undoSteps.Count > 0)
                     {
@@ -161,6 +166,28 @@ namespace AxDHTMLEDLib
                     if (Clipboard.ContainsText()) PasteHTML(Clipboard.GetText());
                     break;
             }
+            return null;
+        }
+
+        /// <summary>The attribute of the innermost font tag still open at the insertion point, or null.</summary>
+        private string FontAttributeAtInsertionPoint(string attribute)
+        {
+            int start, stop;
+            FindBody(out start, out stop);
+            var open = new Stack<string>();
+            foreach (System.Text.RegularExpressions.Match tag in System.Text.RegularExpressions.Regex.Matches(
+                page.Substring(0, stop), @"<(/?)font\b([^>]*)>", System.Text.RegularExpressions.RegexOptions.IgnoreCase))
+            {
+                if (tag.Groups[1].Value == "/") { if (open.Count > 0) open.Pop(); }
+                else open.Push(tag.Groups[2].Value);
+            }
+            foreach (string attributes in open)
+            {
+                var value = System.Text.RegularExpressions.Regex.Match(attributes,
+                    attribute + @"\s*=\s*""?([^"" ]+)", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+                if (value.Success) return value.Groups[1].Value;
+            }
+            return null;
         }
 
         /// <summary>Puts the markup in place of the selected body content, or at the end of the body's content.</summary>
