@@ -26,4 +26,21 @@ Public Class SpellingTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Reaching the end of the text ends the modal dialog, and the window behind it is usable again.
+    ''' </summary>
+    <Fact>
+    Public Sub EndOfTextEndsTheDialogAndLeavesTheMainWindowEnabled()
+        Dim box As New RichTextBox With {.Text = "Ths"}
+        Using main As New Form, dialog As New SpellingDialogForm
+            main.Show()
+            dialog.GetLanguage()
+            Assert.True(dialog.Start(box))
+            AddHandler dialog.Shown, Sub(s, e) dialog.ignoreBtn.PerformClick()
+            dialog.ShowDialog()
+            Assert.False(dialog.Visible)
+            Assert.True(main.Enabled)
+        End Using
+    End Sub
+
 End Class

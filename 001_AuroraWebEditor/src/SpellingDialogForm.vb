@@ -62,9 +62,10 @@ Public Class SpellingDialogForm
         End If
     End Sub
 
-    ' Close the Spell Form
+    ' Close the Spell Form. Setting DialogResult ends ShowDialog as Hide does on Windows; under Mono a
+    ' Hide of a modal form left the main window disabled.
     Private Sub onClose()
-        If Visible Then Hide()
+        If Visible Then DialogResult = DialogResult.Cancel
     End Sub
 
     ' Display most probems and offer fixes
@@ -95,7 +96,7 @@ Public Class SpellingDialogForm
     End Sub
 
     Private Sub cancelBtn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cancelBtn.Click
-        If Visible Then Hide()
+        If Visible Then DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub ChangeAllBtn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles changeAllBtn.Click
