@@ -694,7 +694,9 @@ ExitSub:
             ' not updated.
             On Error GoTo ReportErrors
             If VisualEditing = True Then SaveWYSIWYG(False)
-            txtEdit.SaveFile(RequestedFileName, RichTextBoxStreamType.PlainText)
+            ' The text itself, in the code page the page is read with (Mono's SaveFile writes the wrapped
+            ' display lines, breaking long lines, and drops characters outside ASCII; no byte order mark)
+            System.IO.File.WriteAllBytes(RequestedFileName, System.Text.Encoding.Default.GetBytes(txtEdit.Text))
             boolDirty = False
             Me.Text = StripFileNamePath(RequestedFileName)
             ' Storing the path lets later saves skip the dialog and gives OpenWYSIWYG its BaseURL
