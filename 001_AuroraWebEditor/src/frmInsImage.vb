@@ -124,7 +124,9 @@ Public Class frmInsImage
             End If
             If chkNoPreview.Checked = False Then
                 lblNoPicture.Visible = False
-                imgPreview.Load(txtSrc.Text)
+                ' The chosen file itself: src may now be relative to the page, and the current folder
+                ' need not be the page's
+                imgPreview.Load(cdlBrowse.FileName)
                 cmdUseActual.Enabled = True
                 ImageProcessing()
             End If
