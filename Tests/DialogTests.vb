@@ -124,4 +124,14 @@ Public Class DialogTests
         Assert.True(f.EditVisually)
     End Sub
 
+    <Fact>
+    Public Sub HyperlinkWithImageWritesBorderAsOwnAttribute()
+        Dim f As New frmInsHyperlink
+        f.txtHyperlink.Text = "http://example.com/"
+        f.optLinkTypeImage.Checked = True
+        f.txtImagePath.Text = "pic.png"
+        Press(f, f.cmdOK)
+        Assert.Equal("<a href=""http://example.com/"" border=""0""><img src=""pic.png""></a>", f.OutputCode)
+    End Sub
+
 End Class
