@@ -124,4 +124,31 @@ Public Class DialogTests
         Assert.True(f.EditVisually)
     End Sub
 
+    <Fact>
+    Public Sub NewDocumentOpensCodeViewWhenCodeIsChosen()
+        ' With AskEditingMode on, the answer to the prompt decides the starting tab.
+        Dim oldSetting As String = GetSetting("Aurora Web Editor", "Settings", "AskEditingMode", "false")
+        SaveSetting("Aurora Web Editor", "Settings", "AskEditingMode", "true")
+        Dim answer As EventHandler = Sub(s, e)
+                                         For Each f As Form In Application.OpenForms
+                                             If TypeOf f Is frmEditingMode Then
+                                                 CType(f, frmEditingMode).optCode.Checked = True
+                                                 CType(f, frmEditingMode).cmdOK.PerformClick()
+                                                 Exit For
+                                             End If
+                                         Next
+                                     End Sub
+        AddHandler Application.Idle, answer
+        Dim doc As New frmWrite
+        Try
+            doc.Show()
+            Assert.Equal(0, doc.tabEditingMode.SelectedIndex)
+        Finally
+            RemoveHandler Application.Idle, answer
+            SaveSetting("Aurora Web Editor", "Settings", "AskEditingMode", oldSetting)
+            doc.Hide()
+            doc.Dispose()
+        End Try
+    End Sub
+
 End Class

@@ -749,11 +749,12 @@ ReportErrors:
             Dim WindowModality As New frmEditingMode
             WindowModality.ShowDialog(Me)
             VisualEditingLocal = WindowModality.EditVisually
+        Else
+            VisualEditingLocal = LCase(GetSetting("Aurora Web Editor", "Settings", "DefaultEditingMode", "visual")) = "visual"
         End If
 
-        ' The Or means a default mode of "visual" opens the visual view even when the prompt chose
-        ' code editing.
-        If VisualEditingLocal = True Or LCase(GetSetting("Aurora Web Editor", "Settings", "DefaultEditingMode", "visual")) = "visual" Then
+        ' When asked, the chosen mode decides; otherwise the default mode does.
+        If VisualEditingLocal = True Then
             tabEditingMode.SelectedIndex = 1
             DHTMLEdit.NewDocument()
             OpenWYSIWYG(FilePathLocation)
