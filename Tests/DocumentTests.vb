@@ -1,26 +1,18 @@
 Imports System.Linq
 
 ''' <summary>
-''' Document windows in the main window, made as the program makes them. Tests begin behind the
-''' licence dialog: the main window is shown without its Load (licence dialog and start-up), as
-''' Mono gives an MDI container's ActiveMdiChild only once the container is shown.
+''' Document windows in the main window, made as the program makes them, behind the licence
+''' dialog (see ProgramStart).
 ''' </summary>
 Public Class DocumentTests
     Implements IDisposable
 
     Private Const Page As String = "<html><head><title>T</title></head><body><p>one</p><p>two</p></body></html>"
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "DocumentTests" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly Main As New MainWindow
-
-    Private Class MainWindow
-        Inherits frmMain
-        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        End Sub
-    End Class
+    Private ReadOnly Main As frmMain = StartMainWindow()
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
-        Main.Show()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

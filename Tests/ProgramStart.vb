@@ -1,0 +1,32 @@
+Imports System.Linq
+
+''' <summary>
+''' The main window as the program starts it: its Load runs the licence check, where the test
+''' answers the trial dialog as a user does ("Continue Unregistered"), then the start-up. The
+''' start-up message about the runner's own command line (no such file) is closed.
+''' </summary>
+Friend Module ProgramStart
+
+    Function StartMainWindow() As frmMain
+        Assert.True(Restrictions.TrialValid() > -31, "the trial has expired")
+        SaveSetting("Aurora Web Editor", "Settings", "ShowSplashScreen", "false")
+        SaveSetting("Aurora Web Editor", "Settings", "RunTimes", "1")
+        Dim Answer As New Timer With {.Interval = 50}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If TypeOf Open Is frmEvaluation Then
+                                            CType(Open, frmEvaluation).cmdContinueUnregistered.PerformClick()
+                                        ElseIf Open.Modal Then
+                                            Open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+        Dim Main As New frmMain
+        Main.Show()
+        Answer.Stop()
+        Answer.Dispose()
+        Return Main
+    End Function
+
+End Module
