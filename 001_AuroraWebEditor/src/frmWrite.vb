@@ -791,6 +791,11 @@ ReportErrors:
         Document_Statistics.ReturnOpenDocuments -= 1
     End Sub
 
+    Private Sub frmWrite_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        'Mono raises no MdiChildActivate when a document window closes, so the document tabs are rebuilt here too
+        If TypeOf MdiParent Is frmMain Then CType(MdiParent, frmMain).RefreshTabDocuments()
+    End Sub
+
     ''' <summary>
     ''' Fires every 10000 ms once a keypress enables it. It recolours only if colouring has never
     ''' finished, so after one complete run each tick does nothing; an AutoRefresh setting of

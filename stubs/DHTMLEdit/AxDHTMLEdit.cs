@@ -184,8 +184,8 @@ namespace AxDHTMLEDLib
             foreach (string attributes in open)
             {
                 var value = System.Text.RegularExpressions.Regex.Match(attributes,
-                    attribute + @"\s*=\s*""?([^"" ]+)", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
-                if (value.Success) return value.Groups[1].Value;
+                    attribute + @"\s*=\s*(?:""([^""]*)""|([^"" ]+))", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+                if (value.Success) return value.Groups[1].Success ? value.Groups[1].Value : value.Groups[2].Value;
             }
             return null;
         }

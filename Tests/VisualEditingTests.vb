@@ -1,0 +1,32 @@
+''' <summary>
+''' A document window's visual tab (the DHTML editing stand-in) and its code tab share one page
+''' through frmWrite's own code, as the main window's Insert menu and the tab switch use it. The
+''' main window is shown without its Load (licence dialog and start-up): Mono gives an MDI
+''' container's ActiveMdiChild only once the container is shown.
+''' </summary>
+Public Class VisualEditingTests
+
+    Private Class MainWindow
+        Inherits frmMain
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub VisualInsertsReachCodeTabAndUndoTakesOneBack()
+        Using Main As New MainWindow
+            Main.Show()
+            Main.NewDocument(True)
+            Dim Doc As frmWrite = Main.ActiveMdiChild
+            Assert.True(Doc.VisualEditing)
+            Main.InsertHTMLCodeToVisualEditor("<hr>")
+            Main.InsertHTMLCodeToVisualEditor("<table></table>")
+            Doc.PerformUndo()
+            Doc.SaveWYSIWYG(True)
+            Assert.False(Doc.VisualEditing)
+            Assert.Contains("<hr></body>", Doc.txtEdit.Text)
+            Assert.DoesNotContain("<table", Doc.txtEdit.Text)
+        End Using
+    End Sub
+
+End Class
