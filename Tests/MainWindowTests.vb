@@ -1,24 +1,13 @@
 Imports System.Linq
 
 ''' <summary>
-''' The main window's own procedures acting on its document windows. The main window is shown
-''' without its Load (licence dialog and start-up): Mono gives an MDI container's ActiveMdiChild
-''' only once the container is shown.
+''' The main window's own procedures acting on its document windows, behind the licence dialog
+''' (see ProgramStart).
 ''' </summary>
 Public Class MainWindowTests
     Implements IDisposable
 
-    Private ReadOnly Main As New MainWindow
-
-    Private Class MainWindow
-        Inherits frmMain
-        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        End Sub
-    End Class
-
-    Public Sub New()
-        Main.Show()
-    End Sub
+    Private ReadOnly Main As frmMain = StartMainWindow()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Main.Dispose()
@@ -60,6 +49,7 @@ Public Class MainWindowTests
         Main.CheckCurrentDHTMLFonts()
         Assert.Equal("URW Gothic", Main.cboFont.Text)
         Assert.Equal("3", Main.cboFontSize.Text)
+        Assert.True(Doc.VisualEditing) 'showing the font applies none
     End Sub
 
 End Class

@@ -1,21 +1,12 @@
 ''' <summary>
 ''' A document window's visual tab (the DHTML editing stand-in) and its code tab share one page
-''' through frmWrite's own code, as the main window's Insert menu and the tab switch use it. The
-''' main window is shown without its Load (licence dialog and start-up): Mono gives an MDI
-''' container's ActiveMdiChild only once the container is shown.
+''' through frmWrite's own code, as the main window's Insert menu and the tab switch use it.
 ''' </summary>
 Public Class VisualEditingTests
 
-    Private Class MainWindow
-        Inherits frmMain
-        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        End Sub
-    End Class
-
     <Fact>
     Public Sub VisualInsertsReachCodeTabAndUndoTakesOneBack()
-        Using Main As New MainWindow
-            Main.Show()
+        Using Main As frmMain = StartMainWindow()
             Main.NewDocument(True)
             Dim Doc As frmWrite = Main.ActiveMdiChild
             Assert.True(Doc.VisualEditing)

@@ -992,10 +992,15 @@ Partial Public Class frmMain
     'Puts the visual editor's current font name and size into the formatting toolbar's boxes
     Public Sub CheckCurrentDHTMLFonts()
         On Error Resume Next
+        'Showing a font must not apply it, as choosing one in the boxes does
+        RemoveHandler cboFont.SelectedIndexChanged, AddressOf cboFont_SelectedIndexChanged
+        RemoveHandler cboFontSize.SelectedIndexChanged, AddressOf cboFontSize_SelectedIndexChanged
         With CType(ActiveMdiChild, frmWrite)
             cboFont.Text = .DHTMLEdit.ExecCommand(DHTMLEDLib.DHTMLEDITCMDID.DECMD_GETFONTNAME)
             cboFontSize.Text = .DHTMLEdit.ExecCommand(DHTMLEDLib.DHTMLEDITCMDID.DECMD_GETFONTSIZE)
         End With
+        AddHandler cboFont.SelectedIndexChanged, AddressOf cboFont_SelectedIndexChanged
+        AddHandler cboFontSize.SelectedIndexChanged, AddressOf cboFontSize_SelectedIndexChanged
     End Sub
 
     Public Sub SetDocumentFontSize(ByVal FontSize As Long)
