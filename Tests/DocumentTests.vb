@@ -32,6 +32,16 @@ Public Class DocumentTests
     End Sub
 
     <Fact>
+    Public Sub FileDroppedOnMainWindowOpens()
+        Dim PagePath As String = Path.Combine(Folder, "dropped.htm")
+        File.WriteAllText(PagePath, Page)
+        Dim Drop As New DataObject(DataFormats.FileDrop, New String() {PagePath})
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(Main, New Object() {New DragEventArgs(Drop, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Assert.Equal(PagePath, CType(Main.ActiveMdiChild, frmWrite).FilePathLocation)
+    End Sub
+
+    <Fact>
     Public Sub SaveDocumentWritesLongLineUnbroken()
         ' A narrow window wraps the line on screen; the file keeps it whole, with its accents.
         Dim Text As String = String.Join(" ", Enumerable.Repeat("<p>café</p>", 60))
