@@ -135,6 +135,14 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub PageBackgroundKeepsCaseOfRestOfBodyTag()
+        Dim f As New frmPageBackground
+        f.BodyCodeInput = "<body class=""MainPage"" style=""background-color: red"" onLoad=""StartUp()"">"
+        Press(f, f.cmdOK)
+        Assert.Equal("<body style=""background-color: red"" class=""MainPage"" onLoad=""StartUp()"">", f.BodyCodeOutput)
+    End Sub
+
+    <Fact>
     Public Sub NewDocumentOpensCodeViewWhenCodeIsChosen()
         ' With AskEditingMode on, the answer to the prompt decides the starting tab.
         Dim oldSetting As String = GetSetting("Aurora Web Editor", "Settings", "AskEditingMode", "false")

@@ -1917,7 +1917,7 @@ Partial Public Class frmMain
         Me.btnCloseTaskManager.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnCloseTaskManager.Name = "btnCloseTaskManager"
         Me.btnCloseTaskManager.Size = New System.Drawing.Size(23, 22)
-        Me.btnCloseTaskManager.ToolTipText = "Close the Quick Start bar"
+        Me.btnCloseTaskManager.ToolTipText = "Close the Task Manager bar"
         '
         'tbrMain
         '

@@ -86,6 +86,11 @@ Partial Public Class frmMain
             'Transfer the text to the RTB
             cWin.txtEdit.Text = TextReadIn
 
+            'The page as opened is the oldest state that undo returns to
+            cWin.UndoContents(1) = cWin.txtEdit.Text
+            cWin.UndoMouseStart(1) = cWin.txtEdit.SelectionStart
+            cWin.UndoMouseLength(1) = cWin.txtEdit.SelectionLength
+
         End If
         'Close the TextStream object
         n.Close()

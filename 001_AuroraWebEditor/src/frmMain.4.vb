@@ -337,19 +337,19 @@ Partial Public Class frmMain
                     End If
                     If .cdlFont.Font.Bold Then
                         StrikeThroughElement = StrikeThroughElement & "<b>"
-                        EndElement = EndElement & "</b>"
+                        EndElement = "</b>" & EndElement
                     End If
                     If .cdlFont.Font.Italic Then
                         StrikeThroughElement = StrikeThroughElement & "<i>"
-                        EndElement = EndElement & "</i>"
+                        EndElement = "</i>" & EndElement
                     End If
                     If .cdlFont.Font.Underline Then
                         StrikeThroughElement = StrikeThroughElement & "<u>"
-                        EndElement = EndElement & "</u>"
+                        EndElement = "</u>" & EndElement
                     End If
                     If .cdlFont.Font.Strikeout Then
                         StrikeThroughElement = StrikeThroughElement & "<strike>"
-                        EndElement = EndElement & "</strike>"
+                        EndElement = "</strike>" & EndElement
                     End If
                     ' Worked example: Arial with bold only and the selection "Hi" gives <font
                     ' face="Arial"…> then <b>Hi</b></font>, and this replaces the selection.

@@ -56,7 +56,7 @@ Public Class frmPageBackground
                     ' and the closing quote is kept.
                     ItemPrecedingChar = ""
                 End If
-                BodyCodeInput = Replace(LCase(BodyCodeInput), LCase(Element + ExtractedItemContents + ItemPrecedingChar), "")
+                BodyCodeInput = Replace(BodyCodeInput, Element + ExtractedItemContents + ItemPrecedingChar, "", , , CompareMethod.Text)
                 ExtractExistingItem = CleanUpCSSPropertyValue(ExtractedItemContents)
             End If
 

@@ -59,11 +59,12 @@ Public Class frmWrite
 
     ''' <summary>
     ''' Snapshot ring for the code view. UndoRedoChange fills slots 1 to 30, with slot 1 the newest,
-    ''' and never writes slot 0. The three arrays are kept in step by index.
+    ''' and never writes slot 0. The three arrays are kept in step by index. OpenDocument puts the
+    ''' page as opened in slot 1, in place of the start-up text.
     ''' </summary>
-    Private UndoContents(30) As String
-    Private UndoMouseStart(30) As Long
-    Private UndoMouseLength(30) As Long
+    Friend UndoContents(30) As String
+    Friend UndoMouseStart(30) As Long
+    Friend UndoMouseLength(30) As Long
     ''' <summary>
     ''' Index of the snapshot now shown. PerformUndo moves it up to an older slot; PerformRedo moves
     ''' it down toward 1.
@@ -515,9 +516,31 @@ ExitSub:
         If UndoRedoPosition <> 1 Then UndoRedoPosition -= 1
     End Sub
 
+    ''' <summary>
+    ''' Adds one tab at the start of each line that the selection touches (or the caret's line), or
+    ''' with MoveRight False takes one leading tab from each of them. A selection that ends just
+    ''' after a line break does not take in the next line. The lines stay selected.
+    ''' </summary>
     Public Sub IndentCode(ByVal MoveRight As Boolean)
-
-
+        On Error Resume Next
+        Dim BlockStart As Integer, BlockEnd As Integer, BlockText As String
+        BlockStart = InStrRev(Mid(txtEdit.Text, 1, txtEdit.SelectionStart), vbLf)
+        BlockEnd = txtEdit.SelectionStart + txtEdit.SelectionLength
+        If txtEdit.SelectionLength > 0 And Mid(txtEdit.Text, BlockEnd, 1) = vbLf Then BlockEnd -= 1
+        BlockText = Mid(txtEdit.Text, BlockStart + 1, BlockEnd - BlockStart)
+        If MoveRight = True Then
+            BlockText = vbTab & Replace(BlockText, vbLf, vbLf & vbTab)
+        Else
+            If Mid(BlockText, 1, 1) = vbTab Then BlockText = Mid(BlockText, 2)
+            BlockText = Replace(BlockText, vbLf & vbTab, vbLf)
+        End If
+        txtEdit.SelectionStart = BlockStart
+        txtEdit.SelectionLength = BlockEnd - BlockStart
+        txtEdit.SelectedText = BlockText
+        txtEdit.SelectionStart = BlockStart
+        txtEdit.SelectionLength = Len(BlockText)
+        UndoRedoChange()
+        UpdateDocumentColourCoding(False)
     End Sub
 
     ''' <summary>
@@ -597,8 +620,15 @@ ExitSub:
 
         'set it as a replace dialog
         If SetUpAsReplace = True Then FindTextForm.SetUpReplace()
-        'display the find
-        FindTextForm.ShowDialog()
+        'display the find, owned by this window
+        AddHandler FindTextForm.Shown, AddressOf FindTextForm_Shown
+        FindTextForm.ShowDialog(Me)
+    End Sub
+
+    Private Sub FindTextForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+        'Mono's ShowDialog makes the main window the owner of a dialog shown from a document window,
+        'so the find dialog is given back to this window once it is shown
+        CType(sender, Form).Owner = Me
     End Sub
 
     ''' <summary>
@@ -639,8 +669,8 @@ ExitSub:
             LineEnd = InStr(CurrentLineCount, txtEdit.Text, vbLf)
             If LineEnd >= 1 Then
                 TotalLineCount += 1
-                ' Each search resumes two characters past the LF found.
-                CurrentLineCount = LineEnd + 2
+                ' Each search resumes just past the LF found.
+                CurrentLineCount = LineEnd + 1
             End If
         Loop Until TotalLineCount >= RequestedLine Or LineEnd = 0
         If LineEnd = 0 Then

@@ -1,0 +1,90 @@
+Imports System.Linq
+
+''' <summary>
+''' Code-view editing in a document window of the main window, through the program's own
+''' procedures, behind the licence dialog (see ProgramStart). A modal dialog is answered when the
+''' application goes idle, as a user answers it; any other modal window is closed.
+''' </summary>
+Public Class CodeViewTests
+    Implements IDisposable
+
+    Private ReadOnly Main As frmMain = StartMainWindow()
+    Private Answer As EventHandler
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Answer IsNot Nothing Then RemoveHandler Application.Idle, Answer
+        Main.Dispose()
+    End Sub
+
+    Private Function CodeDocument(ByVal Text As String) As frmWrite
+        Main.NewDocument(True)
+        Dim Doc As frmWrite = Main.ActiveMdiChild
+        Doc.SaveWYSIWYG(True)
+        Doc.txtEdit.Text = Text
+        Return Doc
+    End Function
+
+    Private Sub AnswerModal(Of T As Form)(ByVal Reply As Action(Of T))
+        Answer = Sub(s, e)
+                     For Each Open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                         If TypeOf Open Is T Then
+                             Reply(CType(Open, T))
+                         ElseIf Open.Modal Then
+                             Open.Close()
+                         End If
+                     Next
+                 End Sub
+        AddHandler Application.Idle, Answer
+    End Sub
+
+    <Fact>
+    Public Sub GoToLineReachesLastLineAfterBlankLines()
+        Dim Doc As frmWrite = CodeDocument("one" & vbLf & vbLf & "three" & vbLf & vbLf & "five")
+        AnswerModal(Of frmGoToCharacter)(Sub(f)
+                                             f.txtCharacterNumber.Text = "5"
+                                             f.cmdOK.PerformClick()
+                                         End Sub)
+        Doc.GoToLine()
+        Assert.Equal(Doc.txtEdit.Text.IndexOf("five"), Doc.txtEdit.SelectionStart)
+    End Sub
+
+    <Fact>
+    Public Sub FontDialogClosesStylesInReverseOrder()
+        Dim Doc As frmWrite = CodeDocument("<p>alpha</p>")
+        Doc.txtEdit.Select(3, 5)
+        Doc.cdlFont.Font = New Drawing.Font(Drawing.FontFamily.GenericSansSerif, 10, Drawing.FontStyle.Bold Or Drawing.FontStyle.Underline)
+        AnswerModal(Of Form)(Sub(f) If f.Modal Then f.DialogResult = DialogResult.OK)
+        Main.FormatFont()
+        Assert.Contains("<b><u>alpha</u></b></font></p>", Doc.txtEdit.Text)
+    End Sub
+
+    <Fact>
+    Public Sub UndoAfterOpeningStopsAtPageAsOpened()
+        Dim Page As String = "<html><body><p>opened</p></body></html>"
+        Dim PagePath As String = Path.Combine(Path.GetTempPath(), "undo" & Guid.NewGuid().ToString("N") & ".htm")
+        File.WriteAllText(PagePath, Page)
+        Main.OpenDocument(PagePath)
+        File.Delete(PagePath)
+        Dim Doc As frmWrite = Main.ActiveMdiChild
+        Doc.SaveWYSIWYG(True)
+        Doc.txtEdit.Select(0, 0)
+        Doc.txtEdit.SelectedText = "word"
+        Doc.UndoRedoChange() 'as the space key does, before its space
+        Doc.txtEdit.SelectedText = " "
+        Doc.PerformUndo()
+        Doc.PerformUndo()
+        Assert.Equal(Page, Doc.txtEdit.Text)
+    End Sub
+
+    <Fact>
+    Public Sub IndentAndOutdentMoveSelectedLinesByOneTab()
+        Dim Text As String = "<ul>" & vbLf & "<li>a</li>" & vbLf & "<li>b</li>" & vbLf & "</ul>"
+        Dim Doc As frmWrite = CodeDocument(Text)
+        Doc.txtEdit.Select(5, 21)
+        Main.TextIndentOutDent(True)
+        Assert.Equal("<ul>" & vbLf & vbTab & "<li>a</li>" & vbLf & vbTab & "<li>b</li>" & vbLf & "</ul>", Doc.txtEdit.Text)
+        Main.TextIndentOutDent(False)
+        Assert.Equal(Text, Doc.txtEdit.Text)
+    End Sub
+
+End Class
