@@ -267,6 +267,8 @@ CatchError:
     Public Sub PrintPreview()
 
         Dim dlgPrintPreview As New PrintPreviewDialog
+        ' Mono's preview and print dialogs leave their own print controller on pdoc; start from a preview one.
+        pdoc.PrintController = New Printing.PreviewPrintController
 
         Try
             dlgPrintPreview.Document = pdoc
@@ -314,6 +316,8 @@ CatchError:
         On Error Resume Next
 
         Dim dlgPrint As New PrintDialog
+        ' Mono's preview and print dialogs leave their own print controller on pdoc; start from the printer's.
+        pdoc.PrintController = New Printing.StandardPrintController
         dlgPrint.Document = pdoc
 
         If dlgPrint.ShowDialog() = DialogResult.OK Then
