@@ -213,8 +213,9 @@ ReportInvalidTitle:
         Dim WhileCount As Integer
         txtColourCode.Text = txtEdit.Text
         TempDirty = boolDirty
-        TempSelectionStart = txtEdit.SelectionStart
-        TempSelectionLength = txtEdit.SelectionLength
+        ' Counted as after the pass, with CRLF line ends as LF (Mono's Rtf drops the CR that its Text keeps)
+        TempSelectionStart = Len(Replace(Mid(txtEdit.Text, 1, txtEdit.SelectionStart), vbCrLf, vbLf))
+        TempSelectionLength = Len(Replace(txtEdit.SelectedText, vbCrLf, vbLf))
         'reset everything to the default black - for some reason, the code did not colour code a simple legth text phrase without this
         With txtColourCode
             ' Everything is reset to black regular first, so that colours typed live or left by an
@@ -314,7 +315,17 @@ ReportInvalidTitle:
 ExitSub:
         End While
         ' This assignment raises TextChanged, which is why boolDirty is restored afterwards.
-        txtEdit.Rtf = txtColourCode.Rtf
+        ' Mono's Rtf writes each character past ASCII as \'X (X its hex code), invalid above U+00FF: each
+        ' such escape (not after an escaped backslash) is the text's next character past ASCII, and one above
+        ' U+00FF goes over as \uN?. Its last \par reads as one line break more. Where its Rtf would still
+        ' change the text, the text goes over plain (uncoloured).
+        Dim RtfParts() As String = System.Text.RegularExpressions.Regex.Split(txtColourCode.Rtf, "(?<=(?<!\\)(?:\\\\)*)(\\'[0-9A-F]{2,4})")
+        Dim NonAscii As String = System.Text.RegularExpressions.Regex.Replace(txtColourCode.Text, "[\x00-\x7F]", "")
+        For RtfPart As Integer = 1 To UBound(RtfParts) Step 2
+            If AscW(NonAscii.Chars(RtfPart \ 2)) > 255 Then RtfParts(RtfPart) = "\u" & AscW(NonAscii.Chars(RtfPart \ 2)) & "?" & Mid(RtfParts(RtfPart), 3 + Len(Hex(AscW(NonAscii.Chars(RtfPart \ 2)))))
+        Next
+        txtEdit.Rtf = Replace(String.Concat(RtfParts), "\par" & vbLf & "}", "}")
+        If txtEdit.Text <> Replace(txtColourCode.Text, vbCrLf, vbLf) Then txtEdit.Text = Replace(txtColourCode.Text, vbCrLf, vbLf)
         txtColourCode.Text = ""
 
         'change the text area to match the original mouse position, selection point, dirty state, and focus state.
@@ -356,7 +367,8 @@ ExitSub:
             .SelectionColor = Color.Black
             .SelectionFont = New Font(txtColourCode.SelectionFont.Name, txtColourCode.SelectionFont.Size, FontStyle.Regular)
         End With
-        txtEdit.Rtf = txtColourCode.Rtf
+        ' All of it is black and regular, so the text goes plain: Mono's Rtf would change it (see UpdateDocumentColourCoding)
+        txtEdit.Text = txtColourCode.Text
         txtColourCode.Text = ""
 
         'change the text area to match the original mouse position, selection point, dirty state, and
