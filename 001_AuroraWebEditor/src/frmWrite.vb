@@ -214,8 +214,9 @@ ReportInvalidTitle:
         Dim WhileCount As Integer
         txtColourCode.Text = txtEdit.Text
         TempDirty = boolDirty
-        TempSelectionStart = txtEdit.SelectionStart
-        TempSelectionLength = txtEdit.SelectionLength
+        ' Counted as after the pass, with CRLF line ends as LF (Mono's Rtf drops the CR that its Text keeps)
+        TempSelectionStart = Len(Replace(Mid(txtEdit.Text, 1, txtEdit.SelectionStart), vbCrLf, vbLf))
+        TempSelectionLength = Len(Replace(txtEdit.SelectedText, vbCrLf, vbLf))
         'reset everything to the default black - for some reason, the code did not colour code a simple legth text phrase without this
         With txtColourCode
             ' Everything is reset to black regular first, so that colours typed live or left by an
@@ -315,7 +316,10 @@ ReportInvalidTitle:
 ExitSub:
         End While
         ' This assignment raises TextChanged, which is why boolDirty is restored afterwards.
-        txtEdit.Rtf = txtColourCode.Rtf
+        ' Mono's Rtf ends with a \par that reads as one line break more, and writes characters above U+00FF
+        ' as invalid escapes: where it would change the text, the text goes over plain (uncoloured).
+        txtEdit.Rtf = Replace(txtColourCode.Rtf, "\par" & vbLf & "}", "}")
+        If txtEdit.Text <> Replace(txtColourCode.Text, vbCrLf, vbLf) Then txtEdit.Text = Replace(txtColourCode.Text, vbCrLf, vbLf)
         txtColourCode.Text = ""
 
         'change the text area to match the original mouse position, selection point, dirty state, and focus state.
@@ -357,7 +361,8 @@ ExitSub:
             .SelectionColor = Color.Black
             .SelectionFont = New Font(txtColourCode.SelectionFont.Name, txtColourCode.SelectionFont.Size, FontStyle.Regular)
         End With
-        txtEdit.Rtf = txtColourCode.Rtf
+        ' All of it is black and regular, so the text goes plain: Mono's Rtf would change it (see UpdateDocumentColourCoding)
+        txtEdit.Text = txtColourCode.Text
         txtColourCode.Text = ""
 
         'change the text area to match the original mouse position, selection point, dirty state, and
