@@ -78,13 +78,13 @@ Public Class CodeViewTests
 
     <Fact>
     Public Sub IndentAndOutdentMoveSelectedLinesByOneTab()
-        Dim Text As String = "<ul>" & vbLf & "<li>a</li>" & vbLf & "<li>b</li>" & vbLf & "</ul>"
-        Dim Doc As frmWrite = CodeDocument(Text)
-        Doc.txtEdit.Select(5, 21)
+        Dim Doc As frmWrite = CodeDocument("<ul>" & vbLf & "<li>a</li>" & vbLf & "<li>b</li>" & vbLf & "<li>c</li>" & vbLf & "</ul>")
+        Doc.txtEdit.Select(5, 33)
         Main.TextIndentOutDent(True)
-        Assert.Equal("<ul>" & vbLf & vbTab & "<li>a</li>" & vbLf & vbTab & "<li>b</li>" & vbLf & "</ul>", Doc.txtEdit.Text)
+        Assert.Equal("<ul>" & vbLf & vbTab & "<li>a</li>" & vbLf & vbTab & "<li>b</li>" & vbLf & vbTab & "<li>c</li>" & vbLf & "</ul>", Doc.txtEdit.Text)
+        Doc.txtEdit.Select(5, 0)
         Main.TextIndentOutDent(False)
-        Assert.Equal(Text, Doc.txtEdit.Text)
+        Assert.Equal("<ul>" & vbLf & "<li>a</li>" & vbLf & vbTab & "<li>b</li>" & vbLf & vbTab & "<li>c</li>" & vbLf & "</ul>", Doc.txtEdit.Text)
     End Sub
 
 End Class

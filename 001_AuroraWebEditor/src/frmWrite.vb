@@ -524,14 +524,15 @@ ExitSub:
     ''' <summary>
     ''' Adds one tab at the start of each line that the selection touches (or the caret's line), or
     ''' with MoveRight False takes one leading tab from each of them. A selection that ends just
-    ''' after a line break does not take in the next line. The lines stay selected.
+    ''' after a line break does not take in the next line. The lines stay selected whole.
     ''' </summary>
     Public Sub IndentCode(ByVal MoveRight As Boolean)
         On Error Resume Next
         Dim BlockStart As Integer, BlockEnd As Integer, BlockText As String
         BlockStart = InStrRev(Mid(txtEdit.Text, 1, txtEdit.SelectionStart), vbLf)
-        BlockEnd = txtEdit.SelectionStart + txtEdit.SelectionLength
-        If txtEdit.SelectionLength > 0 And Mid(txtEdit.Text, BlockEnd, 1) = vbLf Then BlockEnd -= 1
+        BlockEnd = txtEdit.SelectionStart + Len(txtEdit.SelectedText)
+        If Len(txtEdit.SelectedText) > 0 And Mid(txtEdit.Text, BlockEnd, 1) = vbLf Then BlockEnd -= 1
+        BlockEnd = InStr(BlockEnd + 1, txtEdit.Text & vbLf, vbLf) - 1
         BlockText = Mid(txtEdit.Text, BlockStart + 1, BlockEnd - BlockStart)
         If MoveRight = True Then
             BlockText = vbTab & Replace(BlockText, vbLf, vbLf & vbTab)
