@@ -61,7 +61,7 @@ Module Error_Handler
             Case 67 'Too Many Files Open
                 ErrorMsg = "There are too many files open." & vbCrLf & "Please close some, and try again."
                 MsgBox(ErrorMsg, MsgBoxStyle.Critical, "Too Many Files Open")
-                Resume Next
+                Exit Function
             ' GeneralErrorHandler also handles 7, but as a Critical box with other wording.
             Case 7  'Insufficient Memory Error
                 ErrorMsg = "There is not enough memory to complete the operation." & vbCrLf & "Please close some applications, and then try again."
