@@ -15,6 +15,7 @@ Public Class FileProcessTests
     Public Sub PathHelpersTakeSlashPaths()
         Assert.Equal("page.htm", StripFileNamePath("/home/me/site/page.htm"))
         Assert.Equal("/home/me/site/", ReturnPathFromFile("/home/me/site/page.htm"))
+        Assert.Equal("/home/me/page/", ReturnPathFromFile("/home/me/page/page"))
         Assert.Equal("", GetFileExtension("/home/me/v1.2/readme"))
     End Sub
 

@@ -27,7 +27,7 @@ Module FileProcess
         Dim Present As String, LocationOfBackslash As Integer
         Present = StripFileNamePath(RequestedFileName)
 
-        LocationOfBackslash = InStr(1, RequestedFileName, Present, CompareMethod.Binary) - 1
+        LocationOfBackslash = Len(RequestedFileName) - Len(Present)
 
         ReturnPathFromFile = Mid$(RequestedFileName, 1, LocationOfBackslash)
 
