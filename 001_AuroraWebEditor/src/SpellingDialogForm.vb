@@ -136,6 +136,7 @@ Public Class SpellingDialogForm
     End Sub
 
     Private Sub suggestionsList_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles suggestionsList.SelectedIndexChanged
+        If suggestionsList.SelectedIndex < 0 Then Exit Sub
         changeToText.Text = CStr(suggestionsList.Items(suggestionsList.SelectedIndex))
     End Sub
 
