@@ -11,6 +11,12 @@ Public Class TemplateTests
             Assert.True(OpenCombinedTemplateFile(Template, Page))
             Assert.Contains("<title>Simple Page</title>", File.ReadAllText(Page))
             Assert.Contains("h1 { color: #336699; }", File.ReadAllText(Path.Combine(Folder, "style.css")))
+
+            ' A table that ends with the empty entry opens the same way.
+            File.Copy(Template, Path.Combine(Folder, "Ended.ctp"))
+            File.AppendAllText(Path.Combine(Folder, "Ended.ctp"), New String(vbNullChar, 9))
+            Assert.True(OpenCombinedTemplateFile(Path.Combine(Folder, "Ended.ctp"), Path.Combine(Folder, "ended.htm")))
+            Assert.Contains("<title>Simple Page</title>", File.ReadAllText(Path.Combine(Folder, "ended.htm")))
         Finally
             Directory.Delete(Folder, True)
         End Try

@@ -115,7 +115,7 @@ Module Template_Procedures
                         FileCount = -1000000
                         Do
                             FileCount = FileCount + 1000000
-                            If FileCount + 999999 > FileLength Then
+                            If FileCount + 999999 >= FileLength Then
                                 TempString = New String(vbNullChar, FileLength - FileCount)
                             Else
                                 TempString = New String(vbNullChar, 1000000)
@@ -145,6 +145,9 @@ Module Template_Procedures
         Exit Sub
 
 ErrHandler:
+
+        If TemplateFileNumber > 0 Then FileClose(TemplateFileNumber)
+        If DestinationFileNumber > 0 Then FileClose(DestinationFileNumber)
 
         If Err.Number = 75 Then
             Exit Sub
@@ -234,11 +237,11 @@ ErrHandler:
                 WorkingFileName = Mid(WorkingFileName, 1, InStr(1, WorkingFileName, vbNullChar) - 1)
                 FileListStart = FileListStart + Len(WorkingFileName) + 1 '+1 for the null char
 
-                ' This end marker returns False before anything is extracted; extraction follows
-                ' only when the table runs to end of file or reaches 999 names.
+                ' This end marker ends the table; extraction follows it, the end of file or 999
+                ' names.
                 If WorkingFileName = "" Or FileStart = 0 Or FileLength = 0 Then
                     FileClose(TemplateFileNumber)
-                    Exit Function
+                    Exit Do
                 End If
 
                 ' Names fill from index 1, so UserAnswer is also the count; at most 999 fit the
@@ -293,6 +296,7 @@ ErrHandler:
         Exit Function
 
 ErrHandler:
+        If TemplateFileNumber > 0 Then FileClose(TemplateFileNumber)
         Exit Function
 
 ErrHandlerVerbose:
@@ -333,7 +337,11 @@ ErrHandlerVerbose:
 
         f = fso.GetFile(RequestedFileName)
         ' 1 opens for reading and 0 reads as ASCII; -1 below reads as Unicode.
-        TemplateDataFileNumber = f.OpenAsTextStream(1, 0)
+        If UseUnicode = False Then
+            TemplateDataFileNumber = f.OpenAsTextStream(1, 0)
+        Else
+            TemplateDataFileNumber = f.OpenAsTextStream(1, -1)
+        End If
 
         OpenedTemplateFileContent = TemplateDataFileNumber.ReadAll
         TemplateDataFileNumber.Close()
