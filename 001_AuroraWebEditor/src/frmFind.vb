@@ -78,12 +78,19 @@ Public Class frmFind
         Dim NewForm As Form = Me.Owner
         Dim StartForm As frmWrite = NewForm
         Dim Curr As Integer
+        Dim Matched As Boolean
 
         ' The first click only reveals the replace controls.
         If cmdReplace.Text = "&Replace..." Then
             SetUpReplace()
         Else
-            If FindText() = True Then
+            ' A match that is already highlighted is replaced where it stands.
+            If Me.chkCase.Checked = True Then
+                Matched = (StartForm.txtEdit.SelectedText = Me.cboFindString.Text)
+            Else
+                Matched = (LCase$(StartForm.txtEdit.SelectedText) = LCase$(Me.cboFindString.Text))
+            End If
+            If Matched OrElse FindText() = True Then
                 ' Setting SelectedText leaves the caret after the new text, so the start is
                 ' restored to keep the replacement selected.
                 Curr = StartForm.txtEdit.SelectionStart
@@ -112,6 +119,11 @@ Public Class frmFind
         Dim NewForm As Form = Me.Owner
         Dim StartForm As frmWrite = NewForm
         Dim Replacements As Integer
+
+        If Me.cboFindString.Text = "" Then Exit Sub
+        ' The search covers the whole document, from the first character.
+        StartForm.txtEdit.SelectionStart = 0
+        StartForm.txtEdit.SelectionLength = 0
 
         ' Each replacement leaves an empty selection after the new text. The next search starts
         ' there and never rescans inserted text.
