@@ -19,7 +19,7 @@ Public Class frmInsTable
         Dim Table As String = "<table"
         'Summary
         If txtSummary.Text <> "" Then
-            Table = Table & " summary=""" & txtSummary.Text & """"
+            Table = Table & " summary=""" & txtSummary.Text.Replace("&", "&amp;").Replace("""", "&quot;").Replace("<", "&lt;").Replace(">", "&gt;") & """"
         End If
         'Aligment (align)
         If cboAlignment.Text <> "" Then
@@ -71,13 +71,13 @@ Public Class frmInsTable
 
         'Terminó con el style
         'Cell spacing, padding, and border size
-        If txtBorder.Text <> "0" Or txtBorder.Text = "" Then
+        If txtBorder.Text <> "0" AndAlso txtBorder.Text <> "" Then
             Table = Table & " border=""" & txtBorder.Text & """"
         End If
-        If txtCellSpacing.Text <> "0" Or txtCellSpacing.Text = "" Then
+        If txtCellSpacing.Text <> "0" AndAlso txtCellSpacing.Text <> "" Then
             Table = Table & " cellspacing=""" & txtCellSpacing.Text & """"
         End If
-        If txtCellPadding.Text <> "0" Or txtCellPadding.Text = "" Then
+        If txtCellPadding.Text <> "0" AndAlso txtCellPadding.Text <> "" Then
             Table = Table & " cellpadding=""" & txtCellPadding.Text & """"
         End If
 
