@@ -48,7 +48,7 @@ Public Class frmInsTable
         End If
         If Me.chkSimpleTableOnly.Checked = False Then
             If Not Me.txtSummary.Text = "" Then
-                Code = Code & " summary=""" & Me.txtSummary.Text & """"
+                Code = Code & " summary=""" & Replace(Me.txtSummary.Text, """", "&quot;") & """"
             End If
             If Not Me.cboAlignment.Text = "" Then
                 Code = Code & " align=""" & LCase(Me.cboAlignment.Text) & """"
@@ -81,12 +81,11 @@ Public Class frmInsTable
             If Not Me.cboRules.Text = "(none)" Then
                 Code = Code & " rules=""" & LCase(Me.cboRules.Text) & """"
             End If
-            ' The default 0 omits the attribute, 4 gives cellspacing="4", and an empty box gives
-            ' cellspacing="".
-            If Me.txtCellSpacing.Text <> "0" Or Me.txtCellSpacing.Text = "" Then
+            ' The default 0 and an empty box omit the attribute, and 4 gives cellspacing="4".
+            If Me.txtCellSpacing.Text <> "0" AndAlso Me.txtCellSpacing.Text <> "" Then
                 Code = Code & " cellspacing=""" & Me.txtCellSpacing.Text & """"
             End If
-            If Me.txtCellPadding.Text <> "0" Or Me.txtCellPadding.Text = "" Then
+            If Me.txtCellPadding.Text <> "0" AndAlso Me.txtCellPadding.Text <> "" Then
                 Code = Code & " cellpadding=""" & Me.txtCellPadding.Text & """"
             End If
             ' The style always begins with border width and style, so it is never empty here; a
