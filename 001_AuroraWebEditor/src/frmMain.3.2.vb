@@ -394,7 +394,7 @@ ErrorHandler:
             EnableDisableObjects(False)
         End If
 
-        tabDocuments.SelectedIndex = LoopCounter - 1
+        tabDocuments.SelectedIndex = CurrenttabDocumentsIndex
     End Sub
 
     Public Sub UpdateTableMenu()
