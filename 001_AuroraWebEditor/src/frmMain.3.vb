@@ -26,6 +26,7 @@ Partial Public Class frmMain
             Case Else                                                  'Otherwise, a template is selected and the routine to open a template is commenced
                 CommenceOpenTemplate(frmNewLoad.RequestedTemplate)
         End Select
+        frmNewLoad.Dispose()                                           'Releases the frmNew form once its result has been used
     End Sub
     ''' <summary>
     ''' Asks where the new page should go, then places a copy of the template in that folder under
