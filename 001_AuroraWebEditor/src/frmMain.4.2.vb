@@ -391,6 +391,7 @@ CatchError:
         e.Graphics.MeasureString(Mid(cWinPrint.txtEdit.Text, printIndex + 1), PrintFont, New SizeF(PrintWidth, PrintHeight), WordWrapSF, CharactersOnPage, LinesOnPage)
 
         e.Graphics.DrawString(Mid(cWinPrint.txtEdit.Text, printIndex + 1), PrintFont, Brushes.Black, PHRect, WordWrapSF)
+        PrintFont.Dispose()
         ' MeasureString with LineLimit counts only the characters on whole lines that fit, which
         ' DrawString also drew. Adding them moves the start of the next page. For example, 3000
         ' characters with 1200 fitting on page one leaves printIndex at 1200, so page two starts
@@ -413,6 +414,7 @@ CatchError:
 ProgramError:
 
         MsgBox("The following error occurred while trying to print the document:" & vbNewLine & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Printing Error")
+        If Not PrintFont Is Nothing Then PrintFont.Dispose()
 
     End Sub
 
