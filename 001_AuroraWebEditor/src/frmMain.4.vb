@@ -166,9 +166,9 @@ Partial Public Class frmMain
                 tabDocuments.Visible = False
                 EnableDisableObjects(False)
             End If            'Actions to take if no docs are found to display.
-            ' When the For loop ends, DocCount equals the open-document count, so this selects the
-            ' last tab. For example, with 3 documents DocCount is 3 and index 2 is selected.
-            tabDocuments.SelectedIndex = DocCount - 1
+            ' This selects the tab of the active document, whose index was recorded in the loop
+            ' above.
+            tabDocuments.SelectedIndex = CurrentDocIndex
 
         End With
 
@@ -330,7 +330,7 @@ Partial Public Class frmMain
                         ' becomes 10.
                         BeginElement = BeginElement & ReturnFontSize(Int(.cdlFont.Font.Size))
                     End If
-                    If Not .cdlFont.Font.Size = "" Then
+                    If .cdlFont.Color <> System.Drawing.SystemColors.ControlText Then
                         ' ColorTranslator.ToHtml gives either a colour name or a #RRGGBB value,
                         ' and LCase lowers it, so a red choice becomes color="red".
                         BeginElement = BeginElement & " color=""" & LCase(System.Drawing.ColorTranslator.ToHtml(.cdlFont.Color)) & """"
