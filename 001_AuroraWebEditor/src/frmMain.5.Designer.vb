@@ -414,7 +414,6 @@ Partial Class frmMain
         '
         Me.mnuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuUndo, Me.mnuRedo, Me.mnuDashUndoRedo, Me.mnuCut, Me.mnuCopy, Me.mnuPaste, Me.mnuClear, Me.mnuSelectAll, Me.mnuDashFind, Me.mnuFind, Me.mnuReplace, Me.mnuDashGotoLine, Me.mnuGoToCharacter, Me.mnuGoToLine})
         Me.mnuEdit.Name = "mnuEdit"
-        Me.mnuEdit.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
         Me.mnuEdit.Size = New System.Drawing.Size(37, 20)
         Me.mnuEdit.Text = "&Edit"
         '
