@@ -205,7 +205,7 @@ Public Class frmOptions
         On Error Resume Next 'Error trap
         'Clear the start-up code and display the default code
         'Display warning: this cannot be undone
-        If MsgBox("This will reset the start-up code to the default Aurora Web Editor code." + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Do you wish to continue?", vbQuestion + vbYesNo + vbCritical, "Reset Start-up Code") = MsgBoxResult.Yes = True Then
+        If MsgBox("This will reset the start-up code to the default Aurora Web Editor code." + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Do you wish to continue?", vbYesNo + vbCritical, "Reset Start-up Code") = MsgBoxResult.Yes = True Then
             txtStartupCode.Text = ReturnDefaultStartupCode()
         End If
     End Sub
