@@ -27,11 +27,19 @@ Public Class frmPageBackground
             StartSearchPosition = InStr(LCase(BodyCodeInput), LCase(FindText)) + Len(FindText)
 
             ' The value ends at the next "; " or ";", or at the closing quote of the attribute if
-            ' no semicolon follows.
-            If InStr(StartSearchPosition, BodyCodeInput, ";") = 0 Then
-                EndCharacterMatch = """"
+            ' that comes first.
+            Dim QuoteCharacter As String
+            QuoteCharacter = """"
+            If InStrRev(LCase(BodyCodeInput), "style='", StartSearchPosition) > InStrRev(LCase(BodyCodeInput), "style=""", StartSearchPosition) Then QuoteCharacter = "'"
+
+            Dim SemicolonPosition As Integer
+            Dim QuotePosition As Integer
+            SemicolonPosition = InStr(StartSearchPosition, BodyCodeInput, ";")
+            QuotePosition = InStr(StartSearchPosition, BodyCodeInput, QuoteCharacter)
+            If SemicolonPosition = 0 Or (QuotePosition >= 1 And QuotePosition < SemicolonPosition) Then
+                EndCharacterMatch = QuoteCharacter
             Else
-                If InStr(StartSearchPosition, BodyCodeInput, "; ") = 0 Then
+                If InStr(StartSearchPosition, BodyCodeInput, "; ") <> SemicolonPosition Then
                     EndCharacterMatch = ";"
                 Else
                     EndCharacterMatch = "; "
@@ -44,7 +52,7 @@ Public Class frmPageBackground
                 SelectedStyleData = Mid(BodyCodeInput, StartSearchPosition, InStr(StartSearchPosition, BodyCodeInput, EndCharacterMatch) - StartSearchPosition)
                 ' The closing quote is not removed with the property, so the style attribute stays
                 ' closed.
-                If EndCharacterMatch = """" Then EndCharacterMatch = ""
+                If EndCharacterMatch = QuoteCharacter Then EndCharacterMatch = ""
                 ExtractExistingItem = CleanUpCSSPropertyValue(SelectedStyleData)
 
                 Dim FindCode As String
@@ -128,10 +136,10 @@ Public Class frmPageBackground
         If CSSCode <> "" Then
             ' Adds a new style attribute if there is none; otherwise puts the new properties
             ' before what the existing one holds.
-            If InStr(BodyCodeInput, "style=""") = 0 Then
-                BodyCodeInput = Replace(BodyCodeInput, LCase("<body"), "<body style=""" & CSSCode & """")
+            If InStr(LCase(BodyCodeInput), "style=""") = 0 Then
+                BodyCodeInput = Replace(BodyCodeInput, LCase("<body"), "<body style=""" & CSSCode & """", 1, -1, CompareMethod.Text)
             Else
-                BodyCodeInput = Replace(BodyCodeInput, "style=""", "style=""" & CSSCode & "; ")
+                BodyCodeInput = Replace(BodyCodeInput, "style=""", "style=""" & CSSCode & "; ", 1, -1, CompareMethod.Text)
             End If
             BodyCodeOutput = BodyCodeInput
         End If
