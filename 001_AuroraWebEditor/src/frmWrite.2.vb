@@ -98,6 +98,7 @@ Public Class frmWrite
 
         'Check to see if the user wants the function to automatically colour code the document first
         If UseColourCoding = False Then Exit Sub
+        If ProcessingColourCoding = True Then Exit Sub
 
         Dim ChunksFound As Boolean = True
         'The variable ChunksFound keeps track wether or not another syntax "chunk" chunk was detected
@@ -486,6 +487,8 @@ Public Class frmWrite
             FindForm.SetUpReplace()
         End If
         FindForm.ShowDialog()
+        Me.RemoveOwnedForm(FindForm)
+        FindForm.Dispose()
     End Sub
 
 
@@ -537,10 +540,10 @@ Public Class frmWrite
             LinePosition = InStr(StringPosition, txtEdit.Text, vbLf)
             If LinePosition >= 1 Then
                 LineCount = LineCount + 1
-                StringPosition = LinePosition + 2
+                StringPosition = LinePosition + 1
             End If
         Loop Until LineCount >= RequestedLineNumber Or LinePosition = 0
-        If LinePosition = 0 Then
+        If LineCount < RequestedLineNumber Then
             MsgBox("The line number you entered exceeds the number of total lines in the document", MsgBoxStyle.Information, "Go To Line")
             Exit Sub
         End If
@@ -581,7 +584,7 @@ Public Class frmWrite
         If FilePathLocation <> "" Then
             cdlSave.FileName = FilePathLocation
         End If
-        cdlSave.ShowDialog()
+        If cdlSave.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         If cdlSave.FileName <> "" Then
@@ -674,7 +677,7 @@ SaveError:
             End If
         End If
 
-        Dim EditVisually As Boolean
+        Dim EditVisually As Boolean = (LCase(GetSetting("Aurora Web Editor", "Settings", "DefaultEditingMode", "visual")) = "visual")
         If LCase(GetSetting("Aurora Web Editor", "Settings", "AskEditingMode", "false")) = "true" Then
             'prompt the user which mode of viewing they prefer
 
@@ -683,8 +686,8 @@ SaveError:
             EditVisually = EditModeSelection.EditVisually
 
         End If
-        ' A DefaultEditingMode of "visual" is enough on its own, whatever the prompt returned.
-        If EditVisually = True Or LCase(GetSetting("Aurora Web Editor", "Settings", "DefaultEditingMode", "visual")) = "visual" Then
+        ' When the prompt is shown, its answer replaces the DefaultEditingMode setting.
+        If EditVisually = True Then
             'If prompted to edit using the visual editor, the view will be changed to the
             'visual editing view mode to begin editing
             tabEditingMode.SelectedIndex = 1
@@ -721,6 +724,7 @@ SaveError:
 
                 ' With no path yet, SaveDocument opens the Save As dialog.
                 SaveDocument(FilePathLocation)
+                If boolDirty = True Then e.Cancel = True
 
             ElseIf ActionTaken = MsgBoxResult.Cancel Then
                 ' Cancel keeps the form open.
@@ -750,7 +754,7 @@ SaveError:
 
 
     'The following code lets a program know when a tab is clicked (by mouse or keyboard) by the user.
-    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.Click
+    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
         ' Index 0 is the code view and 1 is the visual view.
         If tabEditingMode.SelectedIndex = 0 Then
             SaveWYSIWYG(True)
@@ -877,7 +881,7 @@ SaveError:
 
     Private Sub txtEdit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEdit.KeyDown
         'Shift+Enter inserts a line break tag into the code
-        If e.KeyCode = Keys.Return And e.Shift = True Then
+        If e.KeyCode = Keys.Return And e.Shift = True And ProcessingColourCoding = False Then
             txtEdit.SelectionColor = Color.Navy
             txtEdit.SelectionFont = New Font(txtEdit.SelectionFont.Name, txtEdit.SelectionFont.Size, FontStyle.Bold)
             txtEdit.SelectedText = "<br>"
@@ -929,6 +933,10 @@ SaveError:
 
 
         If VisualEditing = False Then
+            If ProcessingColourCoding = True Then
+                CancelColourCode = True
+                Exit Sub
+            End If
 
             If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
 
