@@ -60,6 +60,7 @@ Public Class DocumentTests
         Main.NewDocument(True)
         CType(Main.ActiveMdiChild, frmWrite).FilePathLocation = Path.Combine(Folder, "page.htm")
         Assert.Equal("pic.png", ReturnExcludedPath(Path.Combine(Folder, "pic.png"), Main))
+        Assert.Equal("/backup" & Folder & "/pic.png", ReturnExcludedPath("/backup" & Folder & "/pic.png", Main))
     End Sub
 
 End Class

@@ -23,7 +23,7 @@ Module modExcludePath
 
                 ' The match ignores case: for document C:\Site\index.htm, C:\site\img\a.png gives
                 ' img\a.png.
-                If InStr(1, LCase$(RequestedFileName), WindowPath, CompareMethod.Binary) >= 1 Then
+                If InStr(1, LCase$(RequestedFileName), WindowPath, CompareMethod.Binary) = 1 Then
                     Present = Mid$(RequestedFileName, Len(WindowPath) + 1, Len(RequestedFileName) - Len(WindowPath))
                 End If
             End If
