@@ -114,10 +114,9 @@ Public Class frmInsImage
             cdlBrowse.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         End If
         If cdlBrowse.ShowDialog() = DialogResult.OK Then
-            ' When the document has a file name and the picked file's path contains the document's
-            ' folder, the first characters of the path, as many as that folder's length, are
-            ' dropped so src is written relative to the document.
-            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, ReturnPathFromFile(ParentDocumentFileName)) >= 1 Then
+            ' When the document has a file name and the picked file's path starts with the
+            ' document's folder, that folder is dropped so src is written relative to the document.
+            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, ReturnPathFromFile(ParentDocumentFileName)) = 1 Then
                 txtSrc.Text = Mid(cdlBrowse.FileName, Len(ReturnPathFromFile(ParentDocumentFileName)) + 1)
             Else
                 txtSrc.Text = cdlBrowse.FileName

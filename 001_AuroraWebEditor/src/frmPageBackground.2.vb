@@ -205,7 +205,7 @@ Public Class frmPageBackground
         If cdlBrowse.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' A file inside the parent document's folder is stored as a path relative to that
             ' folder.
-            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, FileProcess.ReturnPathFromFile(ParentDocumentFileName)) >= 1 Then
+            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, FileProcess.ReturnPathFromFile(ParentDocumentFileName)) = 1 Then
                 txtSrc.Text = Mid(cdlBrowse.FileName, Len(FileProcess.ReturnPathFromFile(ParentDocumentFileName)) + 1)
             Else
                 txtSrc.Text = cdlBrowse.FileName

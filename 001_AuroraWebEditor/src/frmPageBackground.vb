@@ -229,10 +229,9 @@ Public Class frmPageBackground
             cdlBrowse.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         End If
         If cdlBrowse.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' If the parent document's folder appears in the chosen path, the text up to the
-            ' length of that folder is dropped, so that an image beside the page is stored
-            ' relative to it.
-            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, FileProcess.ReturnPathFromFile(ParentDocumentFileName)) >= 1 Then
+            ' If the chosen path starts with the parent document's folder, that folder is
+            ' dropped, so that an image beside the page is stored relative to it.
+            If Len(ParentDocumentFileName) > 1 And InStr(cdlBrowse.FileName, FileProcess.ReturnPathFromFile(ParentDocumentFileName)) = 1 Then
                 txtSrc.Text = Mid(cdlBrowse.FileName, Len(FileProcess.ReturnPathFromFile(ParentDocumentFileName)) + 1)
             Else
                 txtSrc.Text = cdlBrowse.FileName
