@@ -140,6 +140,10 @@ Public Class DialogTests
         f.BodyCodeInput = "<body class=""MainPage"" style=""background-color: red"" onLoad=""StartUp()"">"
         Press(f, f.cmdOK)
         Assert.Equal("<body style=""background-color: red"" class=""MainPage"" onLoad=""StartUp()"">", f.BodyCodeOutput)
+
+        f = New frmPageBackground With {.BodyCodeInput = "<body style=""margin-top:5px;margin-left:3px"" onload=""a(); b()"">"}
+        Press(f, f.cmdOK)
+        Assert.Equal("<body style=""margin-top: 5px; margin-left: 3px"" onload=""a(); b()"">", f.BodyCodeOutput)
     End Sub
 
     <Fact>

@@ -34,12 +34,16 @@ Public Class frmPageBackground
             'Begin extraction routine...
             ElementEnd = InStr(LCase(BodyCodeInput), LCase(Element)) + Len(Element)
 
-            ' Chooses where the value ends. If no semicolon follows, it is the last property and
-            ' ends at the closing quote. Otherwise it ends at the first "; " or, failing that, the
-            ' first ";".
-            If InStr(ElementEnd, BodyCodeInput, Chr(59)) = 0 Then
-                ItemPrecedingChar = Chr(34)
-            ElseIf InStr(ElementEnd, BodyCodeInput, Chr(59) + Chr(32)) = 0 Then
+            ' Chooses where the value ends. If the closing quote of the style attribute comes
+            ' before any semicolon, it is the last property and ends at that quote. Otherwise it
+            ' ends at the first ";", with the space after it when there is one.
+            Dim QuoteCharacter As String = Chr(34)
+            If InStrRev(LCase(BodyCodeInput), "style='", ElementEnd) > InStrRev(LCase(BodyCodeInput), "style=" & Chr(34), ElementEnd) Then QuoteCharacter = "'"
+            Dim SemicolonPosition As Integer = InStr(ElementEnd, BodyCodeInput, Chr(59))
+            Dim QuotePosition As Integer = InStr(ElementEnd, BodyCodeInput, QuoteCharacter)
+            If SemicolonPosition = 0 Or (QuotePosition >= 1 And QuotePosition < SemicolonPosition) Then
+                ItemPrecedingChar = QuoteCharacter
+            ElseIf InStr(ElementEnd, BodyCodeInput, Chr(59) + Chr(32)) <> SemicolonPosition Then
                 ItemPrecedingChar = Chr(59)
             Else
                 ItemPrecedingChar = Chr(59) + Chr(32)
@@ -50,7 +54,7 @@ Public Class frmPageBackground
                 ' "background-color:" takes " red" up to "; ", and the removal takes out
                 ' "background-color: red; ".
                 ExtractedItemContents = Mid$(BodyCodeInput, ElementEnd, InStr(ElementEnd, BodyCodeInput, ItemPrecedingChar) - ElementEnd)
-                If ItemPrecedingChar = Chr(34) Then
+                If ItemPrecedingChar = QuoteCharacter Then
                     ' With the closing quote as the terminator, the quote must stay in the tag, so
                     ' only the property text is removed. For example, "margin-top: 5px" is removed
                     ' and the closing quote is kept.
