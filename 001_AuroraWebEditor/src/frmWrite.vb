@@ -192,6 +192,7 @@ ReportInvalidTitle:
         'This is the most CPU intensive part of the program for KoalaEdit 4.1.5.
         On Error Resume Next
         If UseColourCoding = False Then Exit Sub
+        If ProcessingColourCoding = True Then Exit Sub
         Dim TempDirty As Boolean
         Dim TempSelectionStart As Long
         Dim TempSelectionLength As Long
@@ -558,6 +559,11 @@ ExitSub:
         'colour syntax coding due to the resource intense feature on large quantities of text
         On Error Resume Next
         If VisualEditing = False Then
+            ' A paste during recolouring is discarded and ends that run early, as a keystroke is.
+            If ProcessingColourCoding = True Then
+                CancelColourCode = True
+                Exit Sub
+            End If
             If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) = True Then
                 ' Over 82000 characters, with colouring on and the tips setting read here not
                 ' "true", a dialog offers to turn colouring off before the insert.
@@ -629,6 +635,8 @@ ExitSub:
         'display the find, owned by this window
         AddHandler FindTextForm.Shown, AddressOf FindTextForm_Shown
         FindTextForm.ShowDialog(Me)
+        RemoveOwnedForm(FindTextForm)
+        FindTextForm.Dispose()
     End Sub
 
     Private Sub FindTextForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -679,7 +687,7 @@ ExitSub:
                 CurrentLineCount = LineEnd + 1
             End If
         Loop Until TotalLineCount >= RequestedLine Or LineEnd = 0
-        If LineEnd = 0 Then
+        If TotalLineCount < RequestedLine Then
             MsgBox("The line number you entered exceeds the number of total lines in the document", MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, "Go To Line")
             Exit Sub
         Else
@@ -703,14 +711,13 @@ ExitSub:
     End Sub
 
     ''' <summary>
-    ''' Pre-fills the dialog with the current path. Only a non-empty FileName leads to a save, so
-    ''' cancelling the dialog for a document never saved writes nothing.
+    ''' Pre-fills the dialog with the current path. Cancelling the dialog writes nothing.
     ''' </summary>
     Public Sub SaveDocumentAs()
         'displays the save dialog for the user to specify the new path and filename for the document
         On Error Resume Next
         If FilePathLocation <> "" Then cdlSave.FileName = FilePathLocation
-        cdlSave.ShowDialog()
+        If cdlSave.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cdlSave.FileName <> "" Then SaveDocument(cdlSave.FileName)
     End Sub
 
@@ -815,9 +822,10 @@ ReportErrors:
             UserPrompt = MsgBox("Changes made to """ & Me.Text & """ have not yet been saved. Do you want to save changes before closing?" & vbCrLf & vbCrLf & "- Click 'Yes' to save recent changes." & vbCrLf & "- Click 'No' to close this document without saving any changes." & vbCrLf & "- Click 'Cancel' to return to the document without closing it.", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, "Save Changes to " & Me.Text & "?")
             If UserPrompt = MsgBoxResult.Yes Then
                 If DHTMLEdit.IsDirty = True Then SaveWYSIWYG(False)
-                ' For a document never saved this opens the save dialog. Answering No leaves
-                ' e.Cancel False, so the window closes without saving.
+                ' For a document never saved this opens the save dialog. If that is cancelled or
+                ' the save fails, the window stays open.
                 SaveDocument(FilePathLocation)
+                If boolDirty = True Then e.Cancel = True
             ElseIf UserPrompt = MsgBoxResult.Cancel Then
                 'abort the closing component
                 e.Cancel = True
@@ -846,7 +854,7 @@ ReportErrors:
         If ColourCodingCompletedAtLeastOnce = False Then UpdateDocumentColourCoding(False)
     End Sub
 
-    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.Click
+    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
         ' Index 0 is the code tab and index 1 the visual tab, matching the order in which the
         ' designer adds them.
         If tabEditingMode.SelectedIndex = 0 Then
@@ -940,7 +948,7 @@ ReportErrors:
     ''' from just before that keystroke.
     ''' </summary>
     Private Sub txtEdit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEdit.KeyDown
-        If e.KeyCode = Keys.Enter And e.Shift = True Then
+        If e.KeyCode = Keys.Enter And e.Shift = True And ProcessingColourCoding = False Then
             'this inserts a <br> after a line.
             'The normal "enter" keystroke inserts a line break in both Windows and HTML, a "<p></p>" after a linebreak.
             txtEdit.SelectionColor = Color.Navy
