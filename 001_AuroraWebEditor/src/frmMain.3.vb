@@ -31,13 +31,13 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Asks where the new page should go, then places a copy of the template in that folder under
     ''' the template's own file name. OpenCombinedTemplateFile then builds the page from that copy
-    ''' at the path the user chose. Despite its name, OldDocumentPath holds the user's chosen
-    ''' destination, and it is the file finally opened. NewDocumentPath is the copied template.
+    ''' at the path the user chose. ChosenDocumentPath is the user's destination and the file finally
+    ''' opened; CopiedTemplatePath is the copied template.
     ''' </summary>
     Public Sub CommenceOpenTemplate(ByVal RequestedCTPTemplate As String)
         On Error Resume Next                                                                   'Enables error catching
-        Dim NewDocumentPath As String = ""                                                     'Declares the string used as the path of the new document to be opened
-        Dim OldDocumentPath As String = ""                                                     'Declares the string used as the path of the source cached document
+        Dim CopiedTemplatePath As String = ""                                                  'Declares the string used as the path of the copied template
+        Dim ChosenDocumentPath As String = ""                                                  'Declares the string used as the path of the new document to be opened
         ' The loop repeats the save dialog until the user picks a name that does not yet exist or
         ' gives up. Every exit path other than Exit Do leaves the procedure without copying
         ' anything.
@@ -54,8 +54,8 @@ Partial Public Class frmMain
                         cdlTemplateSave.FileName = ""
                         Exit Sub
                     End If
-                Else                               'Otherwise (if the file does not already exist) the filename the new template is to be saved as is collected into the string OldDocumentPath
-                    OldDocumentPath = cdlTemplateSave.FileName
+                Else                               'Otherwise (if the file does not already exist) the filename the new template is to be saved as is collected into the string ChosenDocumentPath
+                    ChosenDocumentPath = cdlTemplateSave.FileName
                     Exit Do                        'The loop is escaped as a document with a unique file name has been chosen and the information needed by the procedure has been retrieved
                 End If
             Else                                   'Otherwise the template is not opened and this procedure is exited
@@ -63,17 +63,17 @@ Partial Public Class frmMain
             End If
         Loop
         ' The dialog is shared with later calls, so the chosen name is cleared here once it has
-        ' been copied into OldDocumentPath.
+        ' been copied into ChosenDocumentPath.
         cdlTemplateSave.FileName = ""                                                          'The file name in the file selection box is cleared
-        NewDocumentPath = (ReturnPathFromFile(OldDocumentPath) & StripFileNamePath(RequestedCTPTemplate))                 'The path of the new CDW document is established, taking the folder path from what the user entered as the path of the new file and adding to it the name of the template the user selected
+        CopiedTemplatePath = (ReturnPathFromFile(ChosenDocumentPath) & StripFileNamePath(RequestedCTPTemplate))                 'The path of the new CDW document is established, taking the folder path from what the user entered as the path of the new file and adding to it the name of the template the user selected
         ' With overwrite set to False, CopyFile raises an error if a file with the template's name
         ' already sits in the destination folder. Under On Error Resume Next that error is skipped
         ' and execution reaches the check below.
-        My.Computer.FileSystem.CopyFile(RequestedCTPTemplate, NewDocumentPath, False)      'The CTP template selected is copied to be under the name of the new CDW document but in the same directory as that of the new document
+        My.Computer.FileSystem.CopyFile(RequestedCTPTemplate, CopiedTemplatePath, False)   'The CTP template selected is copied to be under the name of the new CDW document but in the same directory as that of the new document
         ' The page is opened only when the combining step reports True. Otherwise the procedure
         ' ends without opening anything.
-        If OpenCombinedTemplateFile(NewDocumentPath, OldDocumentPath) = True Then          'If the template is opened correctly the new document under its new name is opened
-            OpenDocument(OldDocumentPath)
+        If OpenCombinedTemplateFile(CopiedTemplatePath, ChosenDocumentPath) = True Then    'If the template is opened correctly the new document under its new name is opened
+            OpenDocument(ChosenDocumentPath)
         End If
     End Sub
     ''' <summary>
