@@ -203,12 +203,12 @@ ErrHandler:
         Dim DestinationFileNumber As Short
         Dim TemplateFileNumber As Short
 
-        Dim UserAnswer As Short
+        Dim EntryCount As Short
         Dim DocumentFileListHold(999) As String
         Dim DocumentFileListCount As Short
-        Dim TempVariable As Short
+        Dim EntryIndex As Short
 
-        UserAnswer = 0
+        EntryCount = 0
 
         On Error GoTo ErrHandler
 
@@ -244,11 +244,11 @@ ErrHandler:
                     Exit Do
                 End If
 
-                ' Names fill from index 1, so UserAnswer is also the count; at most 999 fit the
-                ' 0-999 array.
-                DocumentFileListHold(UserAnswer + 1) = WorkingFileName
-                UserAnswer = UserAnswer + 1
-                If UserAnswer = 999 Then
+                ' Names fill from index 1, so EntryCount is also the last index; at most 999 fit
+                ' the 0-999 array.
+                DocumentFileListHold(EntryCount + 1) = WorkingFileName
+                EntryCount = EntryCount + 1
+                If EntryCount = 999 Then
                     Exit Do
                 End If
 
@@ -264,7 +264,7 @@ ErrHandler:
 
         CombinedTplSelectedOption = 1
 
-        If UserAnswer = 1 Then CombinedTplSelectedOption = 3
+        If EntryCount = 1 Then CombinedTplSelectedOption = 3
 
         If CombinedTplSelectedOption = 1 Or CombinedTplSelectedOption = 2 Then
 
@@ -274,11 +274,11 @@ ErrHandler:
 
         If CombinedTplSelectedOption = 1 Then
 
-            For TempVariable = 2 To UserAnswer
+            For EntryIndex = 2 To EntryCount
                 ' Entry names come from the file, so any that resolve outside the output folder,
                 ' such as one starting "..\", are skipped.
-                If IsPathInsideFolder(ReturnPathFromFile(RequestedHTMLOutputFile), DocumentFileListHold(TempVariable)) Then
-                    ExtractTemplateFile(RequestedFileName, DocumentFileListHold(TempVariable), ReturnPathFromFile(RequestedHTMLOutputFile) & DocumentFileListHold(TempVariable))
+                If IsPathInsideFolder(ReturnPathFromFile(RequestedHTMLOutputFile), DocumentFileListHold(EntryIndex)) Then
+                    ExtractTemplateFile(RequestedFileName, DocumentFileListHold(EntryIndex), ReturnPathFromFile(RequestedHTMLOutputFile) & DocumentFileListHold(EntryIndex))
                 End If
             Next
 
