@@ -754,7 +754,7 @@ SaveError:
 
 
     'The following code lets a program know when a tab is clicked (by mouse or keyboard) by the user.
-    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
+    Private Sub tabEditingMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
         ' Index 0 is the code view and 1 is the visual view.
         If tabEditingMode.SelectedIndex = 0 Then
             SaveWYSIWYG(True)

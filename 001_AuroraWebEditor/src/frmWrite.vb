@@ -669,22 +669,22 @@ ExitSub:
     Public Sub GoToLine()
         If VisualEditing = True Then SaveWYSIWYG(True)
         On Error Resume Next
-        Dim TotalLineCount As Integer, CurrentLineCount As Integer, LineStart As Integer
+        Dim TotalLineCount As Integer, SearchPosition As Integer, LineStart As Integer
         Dim NewVar As Integer, LineEnd As Integer, GoToLineForm As New frmGoToCharacter, RequestedLine As Integer
         GoToLineForm.lblRequestNumber.Text = "Go to line number:"
         GoToLineForm.Text = "Go To Line"
         GoToLineForm.ShowDialog(Me)
         RequestedLine = GoToLineForm.RequestedCharacterNumber
         TotalLineCount = 1
-        CurrentLineCount = 1
+        SearchPosition = 1
         LineEnd = 0
         Do
             LineStart = LineEnd
-            LineEnd = InStr(CurrentLineCount, txtEdit.Text, vbLf)
+            LineEnd = InStr(SearchPosition, txtEdit.Text, vbLf)
             If LineEnd >= 1 Then
                 TotalLineCount += 1
                 ' Each search resumes just past the LF found.
-                CurrentLineCount = LineEnd + 1
+                SearchPosition = LineEnd + 1
             End If
         Loop Until TotalLineCount >= RequestedLine Or LineEnd = 0
         If TotalLineCount < RequestedLine Then
@@ -854,7 +854,7 @@ ReportErrors:
         If ColourCodingCompletedAtLeastOnce = False Then UpdateDocumentColourCoding(False)
     End Sub
 
-    Private Sub tabEditingMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
+    Private Sub tabEditingMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabEditingMode.SelectedIndexChanged
         ' Index 0 is the code tab and index 1 the visual tab, matching the order in which the
         ' designer adds them.
         If tabEditingMode.SelectedIndex = 0 Then
