@@ -9,6 +9,10 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Declared WithEvents so that handlers in this class can attach to the print document's events
+    ''' with Handles clauses.
+    ''' </summary>
     Dim WithEvents pdoc As Printing.PrintDocument = New Drawing.Printing.PrintDocument
 
     <System.Diagnostics.DebuggerNonUserCode()> _

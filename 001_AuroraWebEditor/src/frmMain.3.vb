@@ -3,10 +3,6 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Declared WithEvents so that handlers in this class can attach to the print document's events
-    ''' with Handles clauses.
-    ''' </summary>
-    ''' <summary>
     ''' Shows the template chooser modally and branches on what it reports. ShowDialog blocks until
     ''' frmNew closes, so RequestedTemplate is read only after the user has finished choosing. Under
     ''' On Error Resume Next, any error raised by a statement is skipped and execution continues
