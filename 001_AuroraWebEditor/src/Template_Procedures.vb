@@ -115,7 +115,7 @@ Module Template_Procedures
                         FileCount = -1000000
                         Do
                             FileCount = FileCount + 1000000
-                            If FileCount + 999999 > FileLength Then
+                            If FileCount + 999999 >= FileLength Then
                                 TempString = New String(vbNullChar, FileLength - FileCount)
                             Else
                                 TempString = New String(vbNullChar, 1000000)
@@ -145,6 +145,9 @@ Module Template_Procedures
         Exit Sub
 
 ErrHandler:
+
+        If TemplateFileNumber > 0 Then FileClose(TemplateFileNumber)
+        If DestinationFileNumber > 0 Then FileClose(DestinationFileNumber)
 
         If Err.Number = 75 Then
             Exit Sub
@@ -200,12 +203,12 @@ ErrHandler:
         Dim DestinationFileNumber As Short
         Dim TemplateFileNumber As Short
 
-        Dim UserAnswer As Short
+        Dim EntryCount As Short
         Dim DocumentFileListHold(999) As String
         Dim DocumentFileListCount As Short
-        Dim TempVariable As Short
+        Dim EntryIndex As Short
 
-        UserAnswer = 0
+        EntryCount = 0
 
         On Error GoTo ErrHandler
 
@@ -234,18 +237,18 @@ ErrHandler:
                 WorkingFileName = Mid(WorkingFileName, 1, InStr(1, WorkingFileName, vbNullChar) - 1)
                 FileListStart = FileListStart + Len(WorkingFileName) + 1 '+1 for the null char
 
-                ' This end marker returns False before anything is extracted; extraction follows
-                ' only when the table runs to end of file or reaches 999 names.
+                ' This end marker ends the table; extraction follows it, the end of file or 999
+                ' names.
                 If WorkingFileName = "" Or FileStart = 0 Or FileLength = 0 Then
                     FileClose(TemplateFileNumber)
-                    Exit Function
+                    Exit Do
                 End If
 
-                ' Names fill from index 1, so UserAnswer is also the count; at most 999 fit the
-                ' 0-999 array.
-                DocumentFileListHold(UserAnswer + 1) = WorkingFileName
-                UserAnswer = UserAnswer + 1
-                If UserAnswer = 999 Then
+                ' Names fill from index 1, so EntryCount is also the last index; at most 999 fit
+                ' the 0-999 array.
+                DocumentFileListHold(EntryCount + 1) = WorkingFileName
+                EntryCount = EntryCount + 1
+                If EntryCount = 999 Then
                     Exit Do
                 End If
 
@@ -261,7 +264,7 @@ ErrHandler:
 
         CombinedTplSelectedOption = 1
 
-        If UserAnswer = 1 Then CombinedTplSelectedOption = 3
+        If EntryCount = 1 Then CombinedTplSelectedOption = 3
 
         If CombinedTplSelectedOption = 1 Or CombinedTplSelectedOption = 2 Then
 
@@ -271,11 +274,11 @@ ErrHandler:
 
         If CombinedTplSelectedOption = 1 Then
 
-            For TempVariable = 2 To UserAnswer
+            For EntryIndex = 2 To EntryCount
                 ' Entry names come from the file, so any that resolve outside the output folder,
                 ' such as one starting "..\", are skipped.
-                If IsPathInsideFolder(ReturnPathFromFile(RequestedHTMLOutputFile), DocumentFileListHold(TempVariable)) Then
-                    ExtractTemplateFile(RequestedFileName, DocumentFileListHold(TempVariable), ReturnPathFromFile(RequestedHTMLOutputFile) & DocumentFileListHold(TempVariable))
+                If IsPathInsideFolder(ReturnPathFromFile(RequestedHTMLOutputFile), DocumentFileListHold(EntryIndex)) Then
+                    ExtractTemplateFile(RequestedFileName, DocumentFileListHold(EntryIndex), ReturnPathFromFile(RequestedHTMLOutputFile) & DocumentFileListHold(EntryIndex))
                 End If
             Next
 
@@ -293,6 +296,7 @@ ErrHandler:
         Exit Function
 
 ErrHandler:
+        If TemplateFileNumber > 0 Then FileClose(TemplateFileNumber)
         Exit Function
 
 ErrHandlerVerbose:
@@ -333,7 +337,11 @@ ErrHandlerVerbose:
 
         f = fso.GetFile(RequestedFileName)
         ' 1 opens for reading and 0 reads as ASCII; -1 below reads as Unicode.
-        TemplateDataFileNumber = f.OpenAsTextStream(1, 0)
+        If UseUnicode = False Then
+            TemplateDataFileNumber = f.OpenAsTextStream(1, 0)
+        Else
+            TemplateDataFileNumber = f.OpenAsTextStream(1, -1)
+        End If
 
         OpenedTemplateFileContent = TemplateDataFileNumber.ReadAll
         TemplateDataFileNumber.Close()
