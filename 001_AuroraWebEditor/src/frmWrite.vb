@@ -170,6 +170,8 @@ ReportInvalidTitle:
             If DHTMLEdit.IsDirty = True Then txtEdit.Text = DHTMLEdit.DocumentHTML
             If ResetToEditing = True Then
                 tabEditingMode.SelectedIndex = 0
+                ' Changing the tab runs its handler, which has already switched the view through here.
+                If VisualEditing = False Then Exit Sub
                 txtEdit.Focus()
                 DHTMLEdit.NewDocument()
                 VisualEditing = False
