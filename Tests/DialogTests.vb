@@ -132,6 +132,13 @@ Public Class DialogTests
         f.txtImagePath.Text = "pic.png"
         Press(f, f.cmdOK)
         Assert.Equal("<a href=""http://example.com/"" border=""0""><img src=""pic.png""></a>", f.OutputCode)
+
+        ' Text mode with no text after an image path was typed: Yes to the prompt links the URL.
+        f = New frmInsHyperlink
+        f.txtHyperlink.Text = "http://example.com/"
+        f.txtImagePath.Text = "pic.png"
+        AnswerModalWith(Function(m) m.AcceptButton, Sub() Press(f, f.cmdOK))
+        Assert.Equal("<a href=""http://example.com/"">http://example.com/</a>", f.OutputCode)
     End Sub
 
     <Fact>

@@ -29,4 +29,22 @@ Friend Module ProgramStart
         Return Main
     End Function
 
+    ''' <summary>
+    ''' Runs Action while each idle moment presses the chosen button (AcceptButton or CancelButton)
+    ''' of an open modal window, such as a message box, as a user answers it.
+    ''' </summary>
+    Sub AnswerModalWith(ByVal Choice As Func(Of Form, IButtonControl), ByVal Action As Action)
+        Dim Answer As EventHandler = Sub(s, e)
+                                         For Each Open As Form In Application.OpenForms
+                                             If Open.Modal Then Choice(Open).PerformClick() : Exit For
+                                         Next
+                                     End Sub
+        AddHandler Application.Idle, Answer
+        Try
+            Action()
+        Finally
+            RemoveHandler Application.Idle, Answer
+        End Try
+    End Sub
+
 End Module

@@ -61,9 +61,9 @@ Public Class frmInsHyperlink
         If txtTabIndex.Text <> "" Then
             Code = Code & " tabindex=" & txtTabIndex.Text
         End If
-        ' With neither text nor image path given, the address itself becomes the link text,
-        ' whichever display option is checked.
-        If txtText.Text = "" And txtImagePath.Text = "" Then
+        ' When the checked display option's text or image path is empty, the address itself
+        ' becomes the link text.
+        If txtText.Text = "" And optLinkTypeText.Checked = True Or txtImagePath.Text = "" And optLinkTypeImage.Checked = True Then
             Code = Code & ">" & txtHyperlink.Text & "</a>"
         ElseIf optLinkTypeText.Checked = True Then
             Code = Code & ">" & txtText.Text & "</a>"

@@ -111,9 +111,9 @@ Public Class frmInsHyperlink
             LinkCode = LinkCode & " style=" & Chr(34) & "color: " & sHTMLColourCode & Chr(34)
         End If
 
-        ' And binds tighter than Or, so the URL becomes the link text either when both the text
-        ' and the image path are empty or when "Use URL for text" is checked.
-        If txtText.Text = "" And txtImagePath.Text = "" Or optLinkTypeURL.Checked = True Then
+        ' And binds tighter than Or, so the URL becomes the link text when the chosen text or
+        ' image path is empty (the user agreed to that above) or "Use URL for text" is checked.
+        If txtText.Text = "" And optLinkTypeText.Checked = True Or txtImagePath.Text = "" And optLinkTypeImage.Checked = True Or optLinkTypeURL.Checked = True Then
             LinkCode = LinkCode & ">" & txtHyperlink.Text & "</a>"
         ElseIf optLinkTypeText.Checked = True Then
             LinkCode = LinkCode & ">" & txtText.Text & "</a>"
