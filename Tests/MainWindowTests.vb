@@ -52,4 +52,15 @@ Public Class MainWindowTests
         Assert.True(Doc.VisualEditing) 'showing the font applies none
     End Sub
 
+    <Fact>
+    Public Sub ExitAsksToSaveAndCancelKeepsDocumentOpen()
+        Main.NewDocument(True)
+        Dim Doc As frmWrite = Main.ActiveMdiChild
+        Doc.SaveWYSIWYG(True)
+        Doc.txtEdit.Text = "<p>unsaved</p>"
+        AnswerModalWith(Function(m) m.CancelButton, AddressOf Main.mnuExit.PerformClick)
+        Assert.False(Doc.IsDisposed)
+        Assert.Equal("<p>unsaved</p>", Doc.txtEdit.Text)
+    End Sub
+
 End Class

@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Imports VB = Microsoft.VisualBasic
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
@@ -179,10 +179,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
-        ' End stops the process at once. FormClosing events of this form and of the document
-        ' windows do not run.
+        ' Closing the main window first closes each document window, whose Closing handler offers
+        ' to save unsaved changes; cancelling there keeps the program open.
         On Error Resume Next
-        End
+        Me.Close()
     End Sub
 
     Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuNew.Click
