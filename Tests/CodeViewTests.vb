@@ -1,18 +1,14 @@
-Imports System.Linq
-
 ''' <summary>
 ''' Code-view editing in a document window of the main window, through the program's own
-''' procedures, behind the licence dialog (see ProgramStart). A modal dialog is answered when the
-''' application goes idle, as a user answers it; any other modal window is closed.
+''' procedures, behind the licence dialog (see ProgramStart). A modal dialog is answered through
+''' ProgramStart.AnswerModal.
 ''' </summary>
 Public Class CodeViewTests
     Implements IDisposable
 
     Private ReadOnly Main As frmMain = StartMainWindow()
-    Private Answer As EventHandler
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Answer IsNot Nothing Then RemoveHandler Application.Idle, Answer
         Main.Dispose()
     End Sub
 
@@ -24,27 +20,13 @@ Public Class CodeViewTests
         Return Doc
     End Function
 
-    Private Sub AnswerModal(Of T As Form)(ByVal Reply As Action(Of T))
-        Answer = Sub(s, e)
-                     For Each Open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                         If TypeOf Open Is T Then
-                             Reply(CType(Open, T))
-                         ElseIf Open.Modal Then
-                             Open.Close()
-                         End If
-                     Next
-                 End Sub
-        AddHandler Application.Idle, Answer
-    End Sub
-
     <Fact>
     Public Sub GoToLineReachesLastLineAfterBlankLines()
         Dim Doc As frmWrite = CodeDocument("one" & vbLf & vbLf & "three" & vbLf & vbLf & "five")
         AnswerModal(Of frmGoToCharacter)(Sub(f)
                                              f.txtCharacterNumber.Text = "5"
                                              f.cmdOK.PerformClick()
-                                         End Sub)
-        Doc.GoToLine()
+                                         End Sub, AddressOf Doc.GoToLine)
         Assert.Equal(Doc.txtEdit.Text.IndexOf("five"), Doc.txtEdit.SelectionStart)
     End Sub
 
@@ -53,8 +35,7 @@ Public Class CodeViewTests
         Dim Doc As frmWrite = CodeDocument("<p>alpha</p>")
         Doc.txtEdit.Select(3, 5)
         Doc.cdlFont.Font = New Drawing.Font(Drawing.FontFamily.GenericSansSerif, 10, Drawing.FontStyle.Bold Or Drawing.FontStyle.Underline)
-        AnswerModal(Of Form)(Sub(f) If f.Modal Then f.DialogResult = DialogResult.OK)
-        Main.FormatFont()
+        AnswerModal(Of Form)(Sub(f) If f.Modal Then f.DialogResult = DialogResult.OK, AddressOf Main.FormatFont)
         Assert.Contains("<b><u>alpha</u></b></font></p>", Doc.txtEdit.Text)
     End Sub
 

@@ -137,7 +137,7 @@ Public Class DialogTests
         f = New frmInsHyperlink
         f.txtHyperlink.Text = "http://example.com/"
         f.txtImagePath.Text = "pic.png"
-        AnswerModalWith(Function(m) m.AcceptButton, Sub() Press(f, f.cmdOK))
+        AnswerModal(Of Form)(Sub(m) If m.Modal Then m.AcceptButton.PerformClick(), Sub() Press(f, f.cmdOK))
         Assert.Equal("<a href=""http://example.com/"">http://example.com/</a>", f.OutputCode)
     End Sub
 

@@ -58,7 +58,7 @@ Public Class MainWindowTests
         Dim Doc As frmWrite = Main.ActiveMdiChild
         Doc.SaveWYSIWYG(True)
         Doc.txtEdit.Text = "<p>unsaved</p>"
-        AnswerModalWith(Function(m) m.CancelButton, AddressOf Main.mnuExit.PerformClick)
+        AnswerModal(Of Form)(Sub(m) If m.Modal Then m.CancelButton.PerformClick(), AddressOf Main.mnuExit.PerformClick)
         Assert.False(Doc.IsDisposed)
         Assert.Equal("<p>unsaved</p>", Doc.txtEdit.Text)
     End Sub

@@ -30,13 +30,17 @@ Friend Module ProgramStart
     End Function
 
     ''' <summary>
-    ''' Runs Action while each idle moment presses the chosen button (AcceptButton or CancelButton)
-    ''' of an open modal window, such as a message box, as a user answers it.
+    ''' Runs Action while, each time the application goes idle, Reply answers every open window of
+    ''' type T, as a user answers it; any other modal window is closed.
     ''' </summary>
-    Sub AnswerModalWith(ByVal Choice As Func(Of Form, IButtonControl), ByVal Action As Action)
+    Sub AnswerModal(Of T As Form)(ByVal Reply As Action(Of T), ByVal Action As Action)
         Dim Answer As EventHandler = Sub(s, e)
-                                         For Each Open As Form In Application.OpenForms
-                                             If Open.Modal Then Choice(Open).PerformClick() : Exit For
+                                         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                             If TypeOf Open Is T Then
+                                                 Reply(CType(Open, T))
+                                             ElseIf Open.Modal Then
+                                                 Open.Close()
+                                             End If
                                          Next
                                      End Sub
         AddHandler Application.Idle, Answer
